@@ -224,7 +224,7 @@ Partial Public Class Form_Main
             Else
                 culture = "en-GB"
             End If
-            ConfigurationManager.AppSettings("FirstTime") = "yes"
+            AppConfigFileSettings.UpdateAppSettings("FirstTime", "no")
             AppConfigFileSettings.UpdateAppSettings("Language", culture)
             Program.culture = culture
         Else
@@ -671,7 +671,7 @@ Partial Public Class Form_Main
                                 ' The device path starts right after the fixed part of the
                                 ' notification. That fixed part is three Integers (12 bytes) plus
                                 ' a Guid (16 bytes), so the string is read 28 bytes past LParam.
-                                Dim pDevice As IntPtr = New IntPtr(pDevBroadcastDeviceInterface.ToInt32 + Marshal.SizeOf(GetType(DEV_BROADCAST_DEVICEINTERFACE_A)))
+                                Dim pDevice As IntPtr = New IntPtr(pDevBroadcastDeviceInterface.ToInt64 + Marshal.SizeOf(GetType(DEV_BROADCAST_DEVICEINTERFACE_A)))
                                 'using System.Runtime.Interopservices.Marshal method to get names 
                                 pathname = Marshal.PtrToStringUni(pDevice).ToUpper
                                 ' Upper-casing both sides makes the match case-insensitive. For
@@ -698,7 +698,7 @@ Partial Public Class Form_Main
                             Case DBT_DEVTYP_NET
                             Case DBT_DEVTYP_DEVICEINTERFACE
                                 Dim pDevBroadcastDeviceInterface As IntPtr = m.LParam
-                                Dim pDevice As IntPtr = New IntPtr(pDevBroadcastDeviceInterface.ToInt32 + Marshal.SizeOf(GetType(DEV_BROADCAST_DEVICEINTERFACE_A)))
+                                Dim pDevice As IntPtr = New IntPtr(pDevBroadcastDeviceInterface.ToInt64 + Marshal.SizeOf(GetType(DEV_BROADCAST_DEVICEINTERFACE_A)))
                                 'using System.Runtime.Interopservices.Marshal method to get names 
                                 pathname = Marshal.PtrToStringUni(pDevice).ToUpper
                                 If pathname.Contains("VID_" & Hex(device.myVendorID).ToUpper & "&PID_" & Hex(device.myProductDisplayModulID).ToUpper) Then

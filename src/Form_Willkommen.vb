@@ -11,9 +11,9 @@ Public NotInheritable Class Form_Willkommen
 	''' m_Form_Main is still Nothing, and not when the form is reopened from the main window.
 	''' </summary>
 	Private Sub Form_Willkommen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-		If m_Form_Main Is Nothing Then
+		If My.Forms.m_Form_Main Is Nothing Then
 			Dim kick = New Microsoft.VisualBasic.Devices.Audio
-			kick.Play(My.Resources.Telteren_Sound_Logo, AudioPlayMode.Background)
+			kick.Play(My.Resources.Images.Telteren_Sound_Logo, AudioPlayMode.Background)
 		End If
 		If My.Application.Info.Title <> "" Then
 			Label_ApplicationTitle.Text = My.Application.Info.AssemblyName
@@ -80,7 +80,7 @@ Public NotInheritable Class Form_Willkommen
 		InitializeComponent()
 
 		' Fügen Sie Initialisierungen nach dem InitializeComponent()-Aufruf hinzu.
-		If m_Form_Main IsNot Nothing Then
+		If My.Forms.m_Form_Main IsNot Nothing Then
 			ButtonClose.Visible = True
 			If (Device.device.Connected = Device.device.State.connected) Then
 				Panel2.Visible = True

@@ -4,7 +4,8 @@ Public Class UserControl_Settings_4
     ''' stored units; "2500" is stored as 250.
     ''' </summary>
     Sub save()
-        With Program.Program.Configuration
+        Dim config As SettingNamespace.SettingModule.Struct = Program.Program.Configuration
+        With config
             .EE_KF_PZB = Tb_EE_KF_PZB.Text / 10
             .EE_KF_SZB = Tb_EE_KF_SZB.Text / 10
             .EE_KF_PZF = Tb_EE_KF_PZF.Text / 10
@@ -12,6 +13,7 @@ Public Class UserControl_Settings_4
 
             SettingNamespace.SettingModule.ProjectChanged = True
         End With
+        Program.Program.Configuration = config
     End Sub
 
     ''' <summary>
@@ -26,7 +28,7 @@ Public Class UserControl_Settings_4
     End Sub
 
     Sub translate()
-        With My.Resources.Resource_Language
+        With New My.Resources.Resource_Language
             Lb_EE_KF_SZF.Text = .UserControl_Settings_4_Lb_EE_KF_SZF_Text
             Lb_EE_KF_PZF.Text = .UserControl_Settings_4_Lb_EE_KF_PZF_Text
             Lb_EE_KF_SZB.Text = .UserControl_Settings_4_Lb_EE_KF_SZB_Text

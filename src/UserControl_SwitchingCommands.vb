@@ -98,7 +98,7 @@ Public Class UserControl_SwitchingCommands
         ' The byte arrays in EE_SK_KZ are compared as number strings. The project is marked
         ' changed only when BZ or KZ really differ.
         If OldStruct.EE_SK_BZ <> NewStruct.EE_SK_BZ Or Change.BytesToStringNumber(OldStruct.EE_SK_KZ) <> Change.BytesToStringNumber(NewStruct.EE_SK_KZ) Then
-            ProjectChanged = True
+            SwitchingCommand.ProjectChanged = True
             SwitchingCommands(e.RowIndex) = GetOne(DataGridView1.Rows(e.RowIndex))
         End If
     End Sub

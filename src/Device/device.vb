@@ -75,13 +75,28 @@ Module device
     End Property
 
     ''' <summary>
-    ''' Starts as disconnected and is read-only outside this module.
+    ''' Starts as disconnected. Setting connecting opens the HID, reads the versions into
+    ''' Program.DeviceVersion, enters setup and logs on with the PIN; it ends as connected when all of
+    ''' that succeeds, else as disconnected. The connection label and the buttons follow the state.
     ''' </summary>
     Private _connected As State = State.disconnected
-    Public ReadOnly Property Connected As State
+    Public Property Connected As State
         Get
             Return _connected
         End Get
+        Set(value As State)
+            If value = State.connecting Then
+                _connected = State.connecting
+                Dim hr As Boolean = Program.USB.FindTheHid()
+                Telegram.Send.GETRELEASE(hr)
+                Telegram.Send.ENTER_SETUP(hr)
+                Logon(hr)
+                value = If(hr, State.connected, State.disconnected)
+            End If
+            _connected = value
+            Program.ButtonEnable(value = State.connected)
+            Form_Main.translate()
+        End Set
     End Property
 
 End Module

@@ -401,6 +401,38 @@ Module USB
         End Try
     End Sub
     ''' <summary>
+    ''' Writes one 64-byte telegram as an output report (report ID 0 first) through the write handle
+    ''' and, unless write_only, starts the read of the answer; GetInputReportData then fills
+    ''' InputBuffer, which the WaitFor routines poll. Returns the output report that was written.
+    ''' </summary>
+    Function ExchangeInputAndOutputReports(ByVal packet As Byte(), ByVal write_only As Boolean) As Byte()
+        Dim outputReport(packet.Length) As Byte
+        Dim bytesWritten As Integer
+        Array.Copy(packet, 0, outputReport, 1, packet.Length)
+        If Not FileIO.WriteFile(writeHandle, outputReport, outputReport.Length, bytesWritten, IntPtr.Zero) Then
+            Program.Debug(MyDebugging.ResultOfAPICall("WriteFile"))
+            Return outputReport
+        End If
+        If Not write_only Then
+            Dim readBuffer(outputReport.Length - 1) As Byte
+            Dim success As Boolean
+            Dim d As New ReadInputReportDelegate(AddressOf ReadInputReport)
+            d.BeginInvoke(hidHandle, readHandle, writeHandle, myDeviceDetected, readBuffer, success, AddressOf GetInputReportData, d)
+        End If
+        Return outputReport
+    End Function
+
+    ''' <summary>
+    ''' Runs through ReadInputReportDelegate: waits for one input report on the read handle.
+    ''' </summary>
+    Sub ReadInputReport(ByVal hidHandle As SafeFileHandle, ByVal readHandle As SafeFileHandle, ByVal writeHandle As SafeFileHandle, ByRef myDeviceDetected As Boolean, ByRef readBuffer() As Byte, ByRef success As Boolean)
+        Dim bytesRead As Integer
+        success = FileIO.ReadFile(readHandle, readBuffer, readBuffer.Length, bytesRead, IntPtr.Zero)
+        myDeviceDetected = success
+        If success Then ReDim Preserve readBuffer(bytesRead - 1)
+    End Sub
+
+    ''' <summary>
     ''' Completion callback for a BeginInvoke of ReadInputReportDelegate; AsyncState must be that
     ''' same delegate instance or the cast throws.
     ''' </summary>

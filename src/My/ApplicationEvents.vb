@@ -1,0 +1,21 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        ''' <summary>
+        ''' Sets the shared state that the modules read before anything else sets it, before the splash
+        ''' screen is created: the encodings of the telegram text fields, the empty tables that the
+        ''' first ProjectNew clears, no PIN on record (10000), so that the PIN dialog waits for the user,
+        ''' and the culture saved in My.Settings, which the splash screen reads.
+        ''' </summary>
+        Protected Overrides Function OnInitialize(ByVal commandLineArgs As System.Collections.ObjectModel.ReadOnlyCollection(Of String)) As Boolean
+            Program.Program.AE = New System.Text.ASCIIEncoding
+            Program.Program.UE = New System.Text.UnicodeEncoding
+            Program.Program.Participants = New Participant.Participant.Struct() {}
+            Program.Program.SwitchingCommands = New SwitchingCommand.SwitchingCommand.Struct() {}
+            Program.Program.PIN = 10000
+            Program.Program.culture = My.Settings.culture
+            Return MyBase.OnInitialize(commandLineArgs)
+        End Function
+    End Class
+End Namespace

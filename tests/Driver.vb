@@ -1,0 +1,189 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Starts the program once, the way its start does (My.Application on a thread of its own), and works
+''' its windows from the test thread as a user would: every call into the forms runs on the program's
+''' thread, and modal dialogs are answered by finding them open and pressing their buttons.
+''' </summary>
+Public Class ProgramFixture
+    Public Shared PinDialogAtStart As Boolean
+
+    Public Sub New()
+        Dim ui As New Thread(Sub() Telephone_System_Manager.My.MyApplication.Main(New String() {}))
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.IsBackground = True
+        ui.Start()
+        Dim project As Form_Project = Driver.WaitForm(Of Form_Project)(60)
+        Driver.Click(project.Button_NewProject)
+        Dim pin As Form_Pin = Driver.WaitForm(Of Form_Pin)()
+        PinDialogAtStart = True
+        Driver.Ui(Sub() pin.TextBox_Pin.Text = "1234")
+        Driver.Click(pin.Button_Ok)
+        Driver.WaitUntil(Function() Device.device.Connected = Device.device.State.connected)
+    End Sub
+End Class
+
+<CollectionDefinition("Program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ProgramFixture)
+End Class
+
+Public Module Driver
+    Public ReadOnly Property Main As Form_Main
+        Get
+            Return Application.OpenForms.OfType(Of Form_Main)().First()
+        End Get
+    End Property
+
+    Public Sub Ui(ByVal action As Action)
+        Main.Invoke(action)
+    End Sub
+
+    Public Function Ui(Of T)(ByVal f As Func(Of T)) As T
+        Return CType(Main.Invoke(f), T)
+    End Function
+
+    ''' <summary>Starts an action that opens a modal dialog and returns at once.</summary>
+    Public Sub Begin(ByVal action As Action)
+        Main.BeginInvoke(action)
+    End Sub
+
+    Public Sub WaitUntil(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 30)
+        Dim limit As Date = Date.Now.AddSeconds(seconds)
+        While Not (Application.OpenForms.OfType(Of Form_Main)().Any() AndAlso Ui(condition))
+            If Date.Now > limit Then Throw New TimeoutException("condition not reached")
+            Thread.Sleep(50)
+        End While
+    End Sub
+
+    Public Function OpenForm(Of T As Form)() As T
+        Return Ui(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible))
+    End Function
+
+    Public Function WaitForm(Of T As Form)(Optional ByVal seconds As Integer = 30) As T
+        Dim form As T = Nothing
+        WaitUntil(Function()
+                      form = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                      Return form IsNot Nothing
+                  End Function, seconds)
+        Return form
+    End Function
+
+    Public Sub Click(ByVal button As Button)
+        Begin(Sub() button.PerformClick())
+        Thread.Sleep(100)
+    End Sub
+
+    ''' <summary>
+    ''' Waits for the program's message box with this code as its title, presses the button of the
+    ''' given answer and returns the message.
+    ''' </summary>
+    Public Function Reply(ByVal code As String, Optional ByVal answer As DialogResult = DialogResult.OK, Optional ByVal seconds As Integer = 30) As String
+        Dim box As Form_Messagebox = Nothing
+        WaitUntil(Function()
+                      box = Application.OpenForms.OfType(Of Form_Messagebox)().FirstOrDefault(Function(f) f.Visible AndAlso (code Is Nothing OrElse f.UserControl_Menu_Einstellungen1.Title = code))
+                      Return box IsNot Nothing
+                  End Function, seconds)
+        Dim text As String = Ui(Function() box.Label_Message.Text)
+        Click(Ui(Function() box.Controls.Find("Button_" & If(answer = DialogResult.OK, "Ok", answer.ToString), True).OfType(Of Button)().First()))
+        WaitUntil(Function() Not box.Visible)
+        Return text
+    End Function
+
+    ''' <summary>Types a path into Mono's open or save file dialog and confirms it, or cancels it.</summary>
+    Public Sub AnswerFileDialog(ByVal path As String)
+        Dim dialogForm As Form = Nothing
+        WaitUntil(Function()
+                      dialogForm = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.GetType().Name = "DialogForm")
+                      Return dialogForm IsNot Nothing
+                  End Function)
+        Dim owner As Object = dialogForm.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialogForm)
+        Dim field As Func(Of String, Object) = Function(name) GetType(FileDialog).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(owner)
+        If path Is Nothing Then
+            Click(CType(field("cancelButton"), Button))
+        Else
+            Ui(Sub() CType(field("fileNameComboBox"), ComboBox).Text = path)
+            Click(CType(field("openSaveButton"), Button))
+        End If
+        WaitUntil(Function() Not dialogForm.Visible)
+    End Sub
+
+    ''' <summary>Raises a grid cell click as the mouse does.</summary>
+    Public Sub ClickCell(ByVal grid As DataGridView, ByVal column As String, ByVal row As Integer)
+        Dim onCellClick As MethodInfo = GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Begin(Sub() onCellClick.Invoke(grid, New Object() {New DataGridViewCellEventArgs(grid.Columns(column).Index, row)}))
+        Thread.Sleep(100)
+    End Sub
+
+    ''' <summary>Edits a grid cell and ends the edit, as typing into it does.</summary>
+    Public Sub EditCell(ByVal grid As DataGridView, ByVal column As String, ByVal row As Integer, ByVal value As Object)
+        Dim onCellEndEdit As MethodInfo = GetType(DataGridView).GetMethod("OnCellEndEdit", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Begin(Sub()
+                  grid.Rows(row).Cells(column).Value = value
+                  onCellEndEdit.Invoke(grid, New Object() {New DataGridViewCellEventArgs(grid.Columns(column).Index, row)})
+              End Sub)
+        Thread.Sleep(100)
+    End Sub
+
+    Public ReadOnly Property Participants As UserControl_AssignParticipants
+        Get
+            Return Ui(Function() CType(Main.ButtonAssignParticipants.Tag, UserControl_AssignParticipants))
+        End Get
+    End Property
+
+    Public ReadOnly Property Switching As UserControl_SwitchingCommands
+        Get
+            Return Ui(Function() CType(Main.ButtonSwitchingCommands.Tag, UserControl_SwitchingCommands))
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Leaves the program connected with the adapter attached, its factory PIN and file versions, and a
+    ''' new, unchanged project.
+    ''' </summary>
+    Public Sub Reset()
+        Ui(Sub()
+               TelephoneAdapter.SetFileVersionsToProgram()
+               TelephoneAdapter.ChangedOnAdapter.Clear()
+           End Sub)
+        If Not TelephoneAdapter.Attached OrElse TelephoneAdapter.BootloaderMode OrElse TelephoneAdapter.Pin <> TelephoneAdapter.FactoryPin OrElse Device.device.Connected <> Device.device.State.connected Then
+            If TelephoneAdapter.Attached Then
+                TelephoneAdapter.Detach()
+                WaitUntil(Function() Device.device.Connected = Device.device.State.disconnected)
+            End If
+            TelephoneAdapter.BootloaderMode = False
+            TelephoneAdapter.Pin = TelephoneAdapter.FactoryPin
+            Ui(Sub() Program.Program.PIN = TelephoneAdapter.FactoryPin)
+            TelephoneAdapter.Attach()
+            WaitUntil(Function() Device.device.Connected = Device.device.State.connected)
+        End If
+        Ui(Sub() Program.Program.ProjectChanged = False)
+        Ui(Sub() Program.Program.ProjectNew())
+        Ui(Sub() Main.ButtonAssignParticipants.PerformClick())
+    End Sub
+
+    ''' <summary>Fills the project through the main window: participants, a switching command, a timing.</summary>
+    Public Sub FillProject()
+        Ui(Sub()
+               Main.ButtonAssignParticipants.PerformClick()
+               Main.ButtonSuitesPlus.PerformClick()
+               Main.ButtonSuitesPlus.PerformClick()
+           End Sub)
+        EditCell(Participants.DataGridView1, "Column_DialNumber", 0, "201")
+        EditCell(Participants.DataGridView1, "Column_Name", 0, "Reception")
+        EditCell(Participants.DataGridView1, "Column_DialNumber", 1, "30#")
+        Ui(Sub()
+               Main.ButtonSwitchingCommands.PerformClick()
+               Main.ButtonSuitesPlus.PerformClick()
+           End Sub)
+        EditCell(Switching.DataGridView1, "Column_Parameter", 0, "42")
+        EditCell(Switching.DataGridView1, "Column_Description", 0, "Door")
+        Ui(Sub()
+               Dim config As SettingNamespace.SettingModule.Struct = Program.Program.Configuration
+               config.EE_KF_PZB = 120
+               Program.Program.Configuration = config
+               Main.ButtonAssignParticipants.PerformClick()
+           End Sub)
+    End Sub
+End Module
