@@ -147,7 +147,7 @@ Public Module Driver
                TelephoneAdapter.SetFileVersionsToProgram()
                TelephoneAdapter.ChangedOnAdapter.Clear()
            End Sub)
-        If Not TelephoneAdapter.Attached OrElse TelephoneAdapter.BootloaderMode OrElse TelephoneAdapter.Pin <> TelephoneAdapter.FactoryPin OrElse Device.device.Connected <> Device.device.State.connected Then
+        If Not TelephoneAdapter.Attached OrElse Not TelephoneAdapter.InSetup OrElse TelephoneAdapter.BootloaderMode OrElse TelephoneAdapter.Pin <> TelephoneAdapter.FactoryPin OrElse Device.device.Connected <> Device.device.State.connected Then
             If TelephoneAdapter.Attached Then
                 TelephoneAdapter.Detach()
                 WaitUntil(Function() Device.device.Connected = Device.device.State.disconnected)

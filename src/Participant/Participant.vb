@@ -127,8 +127,11 @@ Module Participant
     ''' </summary>
     Sub RedrawOne(ByVal _p As Struct)
         Dim ucatp As UserControl_AssignParticipants = Form_Main.ButtonAssignParticipants.Tag
-        With ucatp.DataGridView1.Rows
-            .Add(_p.index + 1,
+        ' The cells are filled before the row joins the grid, so CellValueChanged never sees a
+        ' half-filled row (Mono raises it for each value that Rows.Add(values) sets).
+        Dim row As New DataGridViewRow
+        With row
+            .CreateCells(ucatp.DataGridView1, _p.index + 1,
                  Change.Change.BytesToStringNumber(_p.EE_TN_RN),
                  _p.EE_TN_NAME,
                  GetCheckboxImage(_p.EE_TN_SK_AKT),
@@ -138,6 +141,7 @@ Module Participant
                  GetLEDImage(_p.EE_TN_TB),
                  My.Resources.Resource_Language.UserControllTableHeaderParticipants_Button_Test_Text)
         End With
+        ucatp.DataGridView1.Rows.Add(row)
         Form_Main.TextBoxCountParticipants.Text = Program.Program.Participants.Length
     End Sub
 
