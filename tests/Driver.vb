@@ -187,3 +187,17 @@ Public Module Driver
            End Sub)
     End Sub
 End Module
+
+Public Module Events
+    ''' <summary>Raises a control's event through its protected On... method, as Windows Forms does.</summary>
+    Public Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
+        Dim m As Reflection.MethodInfo = target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Begin(Sub() m.Invoke(target, New Object() {e}))
+        Threading.Thread.Sleep(100)
+    End Sub
+
+    Public Sub TypeAndEnter(ByVal box As TextBox, ByVal text As String)
+        Ui(Sub() box.Text = text)
+        Raise(box, "OnKeyUp", New KeyEventArgs(Keys.Enter))
+    End Sub
+End Module
