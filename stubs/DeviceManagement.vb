@@ -12,6 +12,9 @@ Public NotInheritable Class DeviceManagement
 
     Private Shared notificationWindow As IntPtr = IntPtr.Zero
 
+    ' Raised at every arrival and removal, before the window is told.
+    Friend Shared Event DevicesChanged()
+
     ''' <summary>
     ''' The device paths that are attached now.
     ''' </summary>
@@ -44,6 +47,7 @@ Public NotInheritable Class DeviceManagement
     ''' the device path to the registered window, on that window's thread.
     ''' </summary>
     Friend Shared Sub Notify(ByVal arrival As Boolean, ByVal devicePath As String)
+        RaiseEvent DevicesChanged()
         Dim window As Control = If(notificationWindow = IntPtr.Zero, Nothing, Control.FromHandle(notificationWindow))
         If window Is Nothing OrElse window.IsDisposed Then Return
         Dim name As Byte() = System.Text.Encoding.Unicode.GetBytes(devicePath & ChrW(0))

@@ -24,21 +24,18 @@ Namespace HIDBootLoader
 
         Private ReadOnly productID As Integer
         Private ReadOnly image As New SortedDictionary(Of UInteger, Byte)
-        Private WithEvents watch As New Timer With {.Interval = 100}
-        Private WithEvents programming As New Timer With {.Interval = 10}
-        Private pending As List(Of UInteger)
-        Private written As Integer
-
         ''' <summary>
         ''' productID is the product ID under which the device shows up in bootloader mode.
         ''' </summary>
         Public Sub New(ByVal productID As Integer)
             Me.productID = productID
             Controls.AddRange(New Control() {btn_OpenHexFile, btn_ProgramVerify, btn_ResetDevice, progressBar_Status})
-            watch.Start()
+            AddHandler DeviceManagement.DevicesChanged, AddressOf LookForBootloader
+            LookForBootloader()
         End Sub
 
-        Private Sub watch_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles watch.Tick
+        ''' <summary>Runs at every device arrival and removal, as the component's device notification does.</summary>
+        Private Sub LookForBootloader()
             Dim paths() As String = Nothing
             Dim found As Boolean = False
             If New DeviceManagement().FindDeviceFromGuid(Guid.Empty, paths) Then
@@ -104,32 +101,30 @@ Namespace HIDBootLoader
         End Function
 
         ''' <summary>
-        ''' Writes the image into the adapter's program memory, one row of 64 bytes at each timer tick,
-        ''' then reads it back.
+        ''' Writes the image into the adapter's program memory on a thread of its own, one row of 64 bytes
+        ''' at a time, then reads it back.
         ''' </summary>
         Public Sub btn_ProgramVerify_Click(ByVal sender As Object, ByVal e As EventArgs)
-            pending = New List(Of UInteger)(image.Keys)
-            written = 0
             progressBar_Status.Value = 0
             ProgramThreadResults = PROGRAM_RUNNING
-            programming.Start()
+            Dim programThread As New Threading.Thread(AddressOf ProgramVerify) With {.IsBackground = True}
+            programThread.Start()
         End Sub
 
-        Private Sub programming_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles programming.Tick
-            If Not (TelephoneAdapter.Attached AndAlso TelephoneAdapter.BootloaderMode) Then
-                programming.Stop()
-                ProgramThreadResults = PROGRAM_WRITE_FILE_FAILED
-                Return
-            End If
-            Dim row As Integer = Math.Min(64, pending.Count - written)
-            For i As Integer = written To written + row - 1
-                TelephoneAdapter.ProgramMemory(pending(i)) = image(pending(i))
+        Private Sub ProgramVerify()
+            Dim addresses As New List(Of UInteger)(image.Keys)
+            For written As Integer = 0 To addresses.Count - 1 Step 64
+                If Not (TelephoneAdapter.Attached AndAlso TelephoneAdapter.BootloaderMode) Then
+                    ProgramThreadResults = PROGRAM_WRITE_FILE_FAILED
+                    Return
+                End If
+                For i As Integer = written To Math.Min(written + 64, addresses.Count) - 1
+                    TelephoneAdapter.ProgramMemory(addresses(i)) = image(addresses(i))
+                Next
+                progressBar_Status.Value = Math.Min(written + 64, addresses.Count) * 100 \ addresses.Count
+                Threading.Thread.Sleep(20)
             Next
-            written += row
-            progressBar_Status.Value = written * 100 \ pending.Count
-            If written < pending.Count Then Return
-            programming.Stop()
-            For Each address As UInteger In pending
+            For Each address As UInteger In addresses
                 Dim b As Byte
                 If Not TelephoneAdapter.ProgramMemory.TryGetValue(address, b) OrElse b <> image(address) Then
                     ProgramThreadResults = PROGRAM_READ_FILE_FAILED
@@ -141,14 +136,6 @@ Namespace HIDBootLoader
 
         Public Sub btn_ResetDevice_Click(ByVal sender As Object, ByVal e As EventArgs)
             If TelephoneAdapter.Attached AndAlso TelephoneAdapter.BootloaderMode Then TelephoneAdapter.ResetFromBootloader()
-        End Sub
-
-        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-            If disposing Then
-                watch.Dispose()
-                programming.Dispose()
-            End If
-            MyBase.Dispose(disposing)
         End Sub
     End Class
 End Namespace
