@@ -23,8 +23,7 @@ Public Class ConnectionTests
     <Fact>
     Public Sub Logon_WithWrongPin_ShowsE2109AndCancelLeavesDisconnected()
         Reset()
-        TelephoneAdapter.Detach()
-        WaitUntil(Function() Device.device.Connected = Device.device.State.disconnected)
+        Unplug()
         TelephoneAdapter.Pin = 4321
         TelephoneAdapter.Attach()
         Assert.Equal(String.Format(Resource_Language.Receive_Error_Transfererror, Resource_Language.Receive_Error_pin_invalid), Reply("E2109"))
@@ -42,8 +41,7 @@ Public Class ConnectionTests
     <Fact>
     Public Sub Detach_Disconnects_TransferShowsE0009_AttachConnectsAgain()
         Reset()
-        TelephoneAdapter.Detach()
-        WaitUntil(Function() Device.device.Connected = Device.device.State.disconnected)
+        Unplug()
         Assert.Equal(Resource_Language.Usb_Init_not_connected, Ui(Function() Main.LabelConnectionState.Text))
         Assert.False(Ui(Function() Main.ButtonTransfer.Enabled OrElse Main.ButtonGet.Enabled))
         ' The disabled button cannot be pressed; its handler still guards the transfer.

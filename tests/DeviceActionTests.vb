@@ -40,8 +40,7 @@ Public Class DeviceActionTests
         Threading.Thread.Sleep(1500)
         Assert.Equal("00-00-00-00", Ui(Function() BitConverter.ToString(Program.Program.Participants(0).EE_TN_TB)))
 
-        TelephoneAdapter.Detach()
-        WaitUntil(Function() Device.device.Connected = Device.device.State.disconnected)
+        Unplug()
         ClickCell(Participants.DataGridView1, "Column_TeachIn", 0)
         Reply("E0064")
     End Sub
@@ -106,8 +105,7 @@ Public Class DeviceActionTests
         Click(WaitForm(Of Form_TransferData)().Button_Ok)
         Assert.Equal(String.Format(Resource_Language.Receive_Error_Transfererror, Resource_Language.Receive_Error_index_of_participant_or_switching_act_does_not_exist), Reply("E2104"))
 
-        TelephoneAdapter.Detach()
-        WaitUntil(Function() Device.device.Connected = Device.device.State.disconnected)
+        Unplug()
         ClickCell(Switching.DataGridView1, "Column_Test", 0)
         Reply("E0067")
     End Sub

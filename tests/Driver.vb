@@ -149,8 +149,7 @@ Public Module Driver
            End Sub)
         If Not TelephoneAdapter.Attached OrElse Not TelephoneAdapter.InSetup OrElse TelephoneAdapter.BootloaderMode OrElse TelephoneAdapter.Pin <> TelephoneAdapter.FactoryPin OrElse Device.device.Connected <> Device.device.State.connected Then
             If TelephoneAdapter.Attached Then
-                TelephoneAdapter.Detach()
-                WaitUntil(Function() Device.device.Connected = Device.device.State.disconnected)
+                Unplug()
             End If
             TelephoneAdapter.BootloaderMode = False
             TelephoneAdapter.Pin = TelephoneAdapter.FactoryPin
@@ -161,6 +160,12 @@ Public Module Driver
         Ui(Sub() Program.Program.ProjectChanged = False)
         Ui(Sub() Program.Program.ProjectNew())
         Ui(Sub() Main.ButtonAssignParticipants.PerformClick())
+    End Sub
+
+    ''' <summary>Pulls the adapter out and waits until the program has noticed.</summary>
+    Public Sub Unplug()
+        TelephoneAdapter.Detach()
+        WaitUntil(Function() Device.device.Connected = Device.device.State.disconnected)
     End Sub
 
     ''' <summary>Fills the project through the main window: participants, a switching command, a timing.</summary>

@@ -33,25 +33,25 @@ Public Class MainWindowTests
 
     End Sub
 
+    Private Shared Sub ChooseLanguage(ByVal button As Func(Of Form_Language, Button), ByVal culture As String)
+        Begin(Sub() Main.LanguageToolStripMenuItem.PerformClick())
+        Dim language As Form_Language = WaitForm(Of Form_Language)()
+        Click(button(language))
+        Click(language.Button_Ok)
+        WaitUntil(Function() Program.Program.culture = culture)
+    End Sub
+
     <Fact>
     Public Sub Language_ChosenAndConfirmed_IsStoredAndTheProgramSwitchesCulture()
         Reset()
         Try
-            Begin(Sub() Main.LanguageToolStripMenuItem.PerformClick())
-            Dim language As Form_Language = WaitForm(Of Form_Language)()
-            Click(language.UserControl_Language_pc1.button_sprache_de)
-            Click(language.Button_Ok)
-            WaitUntil(Function() Program.Program.culture = "de-DE")
+            ChooseLanguage(Function(f) f.UserControl_Language_pc1.button_sprache_de, "de-DE")
             Assert.Equal("de-DE", Ui(Function() Telephone_System_Manager.My.Settings.culture))
             Dim config As New Xml.XmlDocument
             config.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
             Assert.Equal("de-DE", config.SelectSingleNode("//appSettings/add[@key='Language']/@value").Value)
         Finally
-            Begin(Sub() Main.LanguageToolStripMenuItem.PerformClick())
-            Dim language As Form_Language = WaitForm(Of Form_Language)()
-            Click(language.UserControl_Language_pc1.button_sprache_en)
-            Click(language.Button_Ok)
-            WaitUntil(Function() Program.Program.culture = "en-GB")
+            ChooseLanguage(Function(f) f.UserControl_Language_pc1.button_sprache_en, "en-GB")
         End Try
     End Sub
 

@@ -125,8 +125,7 @@ Public Class TransferTests
         Assert.Equal(Resource_Language.Form_TransferData_ChangePin_Form_Messagebox, Reply(Nothing))
         Assert.Equal(5678US, TelephoneAdapter.Pin)
 
-        TelephoneAdapter.Detach()
-        WaitUntil(Function() Device.device.Connected = Device.device.State.disconnected)
+        Unplug()
         Ui(Sub() Program.Program.PIN = TelephoneAdapter.FactoryPin)
         TelephoneAdapter.Attach()
         Reply("E2109")
