@@ -15,6 +15,9 @@ Namespace My
             Program.Program.SwitchingCommands = New SwitchingCommand.SwitchingCommand.Struct() {}
             Program.Program.PIN = 10000
             Program.Program.culture = My.Settings.culture
+            ' Setting the culture redraws the main form and so creates it; the splash screen knows the
+            ' application start by the main form not existing yet.
+            My.Forms.Form_Main = Nothing
             Return MyBase.OnInitialize(commandLineArgs)
         End Function
     End Class
