@@ -56,7 +56,9 @@ Public NotInheritable Class DeviceManagement
         Marshal.WriteInt32(lParam, 0, size)
         Marshal.WriteInt32(lParam, 4, DBT_DEVTYP_DEVICEINTERFACE)
         Marshal.WriteInt32(lParam, 8, 0)
-        Marshal.Copy(New Guid("4d1e55b2-f16f-11cf-88cb-001111000030").ToByteArray(), 0, lParam + 12, 16)
+        Dim hidGuid As Guid
+        Hid.HidD_GetHidGuid(hidGuid)
+        Marshal.Copy(hidGuid.ToByteArray(), 0, lParam + 12, 16)
         Marshal.Copy(name, 0, lParam + 28, name.Length)
         Dim m As Message = Message.Create(notificationWindow, WM_DEVICECHANGE, New IntPtr(If(arrival, DBT_DEVICEARRIVAL, DBT_DEVICEREMOVECOMPLETE)), lParam)
         Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)

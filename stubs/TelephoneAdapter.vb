@@ -112,26 +112,6 @@ Public NotInheritable Class TelephoneAdapter
         Answer(Cmd.ERROR, Text.Encoding.ASCII.GetBytes(code))
     End Sub
 
-    Private Shared Function Text20(ByVal telegram As Byte(), ByVal start As Integer, ByVal length As Integer) As String
-        Dim s As String = Text.Encoding.ASCII.GetString(telegram, start, length)
-        Dim nul As Integer = s.IndexOf(ChrW(0))
-        Return If(nul >= 0, s.Substring(0, nul), s)
-    End Function
-
-    Private Shared Function Field20(ByVal s As String) As Byte()
-        Dim b As Byte() = Text.Encoding.ASCII.GetBytes(s)
-        Array.Resize(b, 20)
-        Return b
-    End Function
-
-    Private Shared Function Sum(ByVal data As Byte()) As UInteger
-        Dim total As UInteger = 0
-        For Each b As Byte In data
-            total += b
-        Next
-        Return total
-    End Function
-
     Private Shared Function RecordSize(ByVal ftype As String) As Integer
         Return If(ftype = FN.PARTICIPANTS, 126, 63)
     End Function
@@ -181,16 +161,16 @@ Public NotInheritable Class TelephoneAdapter
                 Pin = BitConverter.ToUInt16(t, 1)
                 Answer(Cmd.ACK)
             Case Cmd.GET_FILEVERSION
-                Dim ftype As String = Text20(t, 1, 20)
+                Dim ftype As String = Bytes.Bytes.ToCharAE(1, t, 20)
                 If FileVersions.ContainsKey(ftype) Then Answer(Cmd.ACK_GFVERS, FileVersions(ftype)) Else AnswerError("E2120")
             Case Cmd.VERIFY_LIST
-                Dim ftype As String = Text20(t, 1, 20)
-                Dim answerData As Byte() = Field20(ftype)
+                Dim ftype As String = Bytes.Bytes.ToCharAE(1, t, 20)
+                Dim answerData As Byte() = Bytes.Bytes.FromCharAE(ftype, 20)
                 Array.Resize(answerData, 21)
                 answerData(20) = If(ChangedOnAdapter.Contains(ftype), CByte(1), CByte(0))
                 Answer(Cmd.ACK_VERIFY, answerData)
             Case Cmd.INIWRITE
-                Dim ftype As String = Text20(t, 5, 20)
+                Dim ftype As String = Bytes.Bytes.ToCharAE(5, t, 20)
                 If Not FileVersions.ContainsKey(ftype) Then
                     AnswerError("E2120")
                 Else
@@ -210,7 +190,7 @@ Public NotInheritable Class TelephoneAdapter
                     Answer(Cmd.ACK)
                 End If
             Case Cmd.ENDOFTRANSM
-                If receiving IsNot Nothing AndAlso BitConverter.ToUInt32(t, 1) = Sum(receiving) Then
+                If receiving IsNot Nothing AndAlso BitConverter.ToUInt32(t, 1) = Packets.calc_chksum(receiving) Then
                     Files(receivingType) = receiving
                     ChangedOnAdapter.Remove(receivingType)
                     Answer(Cmd.ACK)
@@ -219,7 +199,7 @@ Public NotInheritable Class TelephoneAdapter
                 End If
                 receiving = Nothing
             Case Cmd.INIREAD
-                Dim ftype As String = Text20(t, 3, 20)
+                Dim ftype As String = Bytes.Bytes.ToCharAE(3, t, 20)
                 If Not FileVersions.ContainsKey(ftype) Then
                     AnswerError("E2120")
                 Else
@@ -228,7 +208,7 @@ Public NotInheritable Class TelephoneAdapter
                     Dim header As New List(Of Byte)(BitConverter.GetBytes(CUShort(sending.Length)))
                     header.Add(CByte(RecordsInUse(ftype, sending)))
                     header.Add(t(2))
-                    header.AddRange(Field20(ftype))
+                    header.AddRange(Bytes.Bytes.FromCharAE(ftype, 20))
                     Answer(Cmd.ACK_RD, header.ToArray())
                 End If
             Case Cmd.ACK
@@ -241,7 +221,7 @@ Public NotInheritable Class TelephoneAdapter
                         sendingOffset += 63
                         Answer(Cmd.RAWDATA, chunk)
                     Else
-                        Answer(Cmd.ENDOFTRANSM, BitConverter.GetBytes(Sum(sending)))
+                        Answer(Cmd.ENDOFTRANSM, BitConverter.GetBytes(Packets.calc_chksum(sending)))
                         sending = Nothing
                     End If
                 End If

@@ -7,11 +7,7 @@ Public Class DeviceActionTests
     Private Shared Sub FillAndTransfer()
         Reset()
         FillProject()
-        Begin(Sub() Main.ButtonTransfer.PerformClick())
-        Dim transfer As Form_TransferData = WaitForm(Of Form_TransferData)()
-        Ui(Sub() transfer.CheckBoxSettings.Checked = True)
-        Click(transfer.Button_Ok)
-        Reply(Nothing)
+        TransferAll()
     End Sub
 
     <Fact>

@@ -162,6 +162,15 @@ Public Module Driver
         Ui(Sub() Main.ButtonAssignParticipants.PerformClick())
     End Sub
 
+    ''' <summary>Transfer from the toolbar with all three parts checked, answered up to its closing message.</summary>
+    Public Function TransferAll() As String
+        Begin(Sub() Main.ButtonTransfer.PerformClick())
+        Dim transfer As Form_TransferData = WaitForm(Of Form_TransferData)()
+        Ui(Sub() transfer.CheckBoxSettings.Checked = True)
+        Click(transfer.Button_Ok)
+        Return Reply(Nothing)
+    End Function
+
     ''' <summary>Pulls the adapter out and waits until the program has noticed.</summary>
     Public Sub Unplug()
         TelephoneAdapter.Detach()

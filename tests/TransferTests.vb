@@ -4,15 +4,6 @@ Imports Telephone_System_Manager.Telegram
 
 <Collection("Program")>
 Public Class TransferTests
-    ''' <summary>Transfer from the toolbar with all three parts checked, answered up to its success message.</summary>
-    Private Shared Function TransferAll() As String
-        Begin(Sub() Main.ButtonTransfer.PerformClick())
-        Dim transfer As Form_TransferData = WaitForm(Of Form_TransferData)()
-        Ui(Sub() transfer.CheckBoxSettings.Checked = True)
-        Click(transfer.Button_Ok)
-        Return Reply(Nothing)
-    End Function
-
     <Fact>
     Public Sub Transfer_PreselectsUnsentParts_AndTheAdapterHoldsWhatFileWriteMakes()
         Reset()
