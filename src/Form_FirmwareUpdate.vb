@@ -130,7 +130,8 @@ Public Class Form_FirmwareUpdate
             DialogResult = Windows.Forms.DialogResult.OK
         Else
             Call translate()
-            ' Both buttons carry a DialogResult from the designer. Setting Retry here makes
+            ' Ok carries no DialogResult of its own, so the dialog closes only when this handler
+            ' says so (Mono closes it as soon as the result is set). Setting Retry here makes
             ' FormClosing cancel the close, so the dialog stays open for the next step.
             DialogResult = Windows.Forms.DialogResult.Retry
         End If

@@ -188,7 +188,7 @@ Partial Class Form_TransferData
         Me.Button_Ok.BackgroundImageMouseDown = My.Resources.Images.button_cancel_down
         Me.Button_Ok.BackgroundImageMouseHover = My.Resources.Images.button_cancel
         Me.Button_Ok.BackgroundImageMouseUp = My.Resources.Images.button_cancel
-        Me.Button_Ok.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Button_Ok.DialogResult = System.Windows.Forms.DialogResult.None
         Me.Button_Ok.Dock = System.Windows.Forms.DockStyle.Right
         Me.Button_Ok.FlatAppearance.BorderSize = 0
         Me.Button_Ok.FlatAppearance.CheckedBackColor = System.Drawing.Color.Transparent

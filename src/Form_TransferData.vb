@@ -437,7 +437,9 @@ Public Class Form_TransferData
             fc.ShowDialog()
         End Try
         Form_Main.Refresh()
-        Me.Close()
+        ' Ok carries no DialogResult of its own: Mono closes a dialog as soon as its result is
+        ' set, and FormClosed would take the progress handler away before the transfer starts.
+        DialogResult = Windows.Forms.DialogResult.OK
     End Sub
     Private Sub Form_TransferData_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         RemoveHandler Telephone_System_Manager.Telegram.Packets.isSent, AddressOf isSent_Callback

@@ -506,9 +506,10 @@ Public Class UserControl_AssignParticipants
 
     Private Sub DataGridView1_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles DataGridView1.Enter
 
-        If DataGridView1.SelectedCells.Count > 0 Then
-            ' When the grid is entered with a selection, the current cell moves to the dial number
-            ' of row 0.
+        If DataGridView1.SelectedCells.Count > 0 AndAlso DataGridView1.EditingControl Is Nothing AndAlso MouseButtons = MouseButtons.None Then
+            ' When the focus comes into the grid from outside with a selection, the current cell
+            ' moves to the dial number of row 0. Mono raises Enter again each time the grid's own
+            ' editing control takes or gives up the focus, and a click goes to the clicked cell.
             DataGridView1.CurrentCell = DataGridView1(DataGridView1.Columns("Column_DialNumber").Index, 0)
         End If
 

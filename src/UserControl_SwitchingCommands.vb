@@ -248,8 +248,10 @@ Public Class UserControl_SwitchingCommands
 #End Region
 
     Private Sub DataGridView1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.Enter
-        If DataGridView1.SelectedCells.Count > 0 Then
-            ' Focus entering the grid always jumps to the parameter cell of the first row.
+        If DataGridView1.SelectedCells.Count > 0 AndAlso DataGridView1.EditingControl Is Nothing AndAlso MouseButtons = MouseButtons.None Then
+            ' Focus entering the grid from outside jumps to the parameter cell of the first row. Mono
+            ' raises Enter again each time the grid's own editing control takes or gives up the
+            ' focus, and a click goes to the clicked cell.
             DataGridView1.CurrentCell = DataGridView1(DataGridView1.Columns("Column_Parameter").Index, 0)
         End If
     End Sub

@@ -134,6 +134,12 @@ Namespace HIDBootLoader
             ProgramThreadResults = PROGRAM_SUCCESS
         End Sub
 
+        ''' <summary>Stops following the device notifications, as the component does when disposed.</summary>
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            RemoveHandler DeviceManagement.DevicesChanged, AddressOf LookForBootloader
+            MyBase.Dispose(disposing)
+        End Sub
+
         Public Sub btn_ResetDevice_Click(ByVal sender As Object, ByVal e As EventArgs)
             If TelephoneAdapter.Attached AndAlso TelephoneAdapter.BootloaderMode Then TelephoneAdapter.ResetFromBootloader()
         End Sub

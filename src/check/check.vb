@@ -51,7 +51,7 @@ Module check
     End Function
 
     Function Range(ByVal str As String, ByVal min As Integer, ByVal max As Integer, ByRef msg As String) As Boolean
-        Dim Value As Integer
+        Dim Value As ULong
         Dim Result As Boolean = False
         ' Bounds are inclusive. Text with a sign or other non-digits fails the parse. msg is shown
         ' in front of the range message on failure.
