@@ -116,14 +116,37 @@ Public Module Driver
         Thread.Sleep(100)
     End Sub
 
-    ''' <summary>Edits a grid cell and ends the edit, as typing into it does.</summary>
-    Public Sub EditCell(ByVal grid As DataGridView, ByVal column As String, ByVal row As Integer, ByVal value As Object)
-        Dim onCellEndEdit As MethodInfo = GetType(DataGridView).GetMethod("OnCellEndEdit", BindingFlags.Instance Or BindingFlags.NonPublic)
-        Begin(Sub()
-                  grid.Rows(row).Cells(column).Value = value
-                  onCellEndEdit.Invoke(grid, New Object() {New DataGridViewCellEventArgs(grid.Columns(column).Index, row)})
-              End Sub)
-        Thread.Sleep(100)
+    ''' <summary>Runs xdotool on the tests' X display: the mouse and keyboard of a user.</summary>
+    Public Sub Xdotool(ByVal args As String)
+        Using p As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("xdotool", args) With {.UseShellExecute = False})
+            p.WaitForExit()
+        End Using
+        Thread.Sleep(150)
+    End Sub
+
+    ''' <summary>Clicks a control with the mouse at a point of its own.</summary>
+    Public Sub MouseClick(ByVal target As Control, ByVal point As Drawing.Point)
+        Dim screen As Drawing.Point = Ui(Function() target.PointToScreen(point))
+        Xdotool("mousemove " & screen.X & " " & screen.Y)
+        Xdotool("click 1")
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a grid's text cell with the mouse, which makes it current and lets the program begin the
+    ''' edit (no message may come of the click), selects its text, types the new text and presses the
+    ''' key, then waits until the edit of that cell has ended or a message shows.
+    ''' </summary>
+    Public Sub EditCell(ByVal grid As DataGridView, ByVal column As String, ByVal row As Integer, ByVal text As String, Optional ByVal key As String = "Return")
+        Dim cell As Drawing.Rectangle = Ui(Function() grid.GetCellDisplayRectangle(grid.Columns(column).Index, row, True))
+        MouseClick(grid, New Drawing.Point(cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2))
+        Dim editing As Func(Of Boolean) = Function() grid.IsCurrentCellInEditMode AndAlso grid.CurrentCell.RowIndex = row AndAlso grid.CurrentCell.OwningColumn.Name = column
+        WaitUntil(Function() editing() OrElse OpenForm(Of Form_Messagebox)() IsNot Nothing)
+        Assert.Null(OpenForm(Of Form_Messagebox)())
+        Xdotool("key ctrl+a")
+        Xdotool("type " & text)
+        WaitUntil(Function() grid.EditingControl.Text = text)
+        Xdotool("key " & key)
+        WaitUntil(Function() Not editing() OrElse OpenForm(Of Form_Messagebox)() IsNot Nothing)
     End Sub
 
     Public ReadOnly Property Participants As UserControl_AssignParticipants
@@ -157,6 +180,8 @@ Public Module Driver
             TelephoneAdapter.Attach()
             WaitUntil(Function() Device.device.Connected = Device.device.State.connected)
         End If
+        ' The focus leaves the tables, as a click on New takes it, which ends an edit still open there.
+        Ui(Sub() Main.ButtonNew.Focus())
         Ui(Sub() Program.Program.ProjectChanged = False)
         Ui(Sub() Program.Program.ProjectNew())
         Ui(Sub() Main.ButtonAssignParticipants.PerformClick())
@@ -184,15 +209,15 @@ Public Module Driver
                Main.ButtonSuitesPlus.PerformClick()
                Main.ButtonSuitesPlus.PerformClick()
            End Sub)
-        EditCell(Participants.DataGridView1, "Column_DialNumber", 0, "201")
+        EditCell(Participants.DataGridView1, "Column_DialNumber", 0, "201", "Tab")
+        EditCell(Participants.DataGridView1, "Column_DialNumber", 1, "30#", "Tab")
         EditCell(Participants.DataGridView1, "Column_Name", 0, "Reception")
-        EditCell(Participants.DataGridView1, "Column_DialNumber", 1, "30#")
         Ui(Sub()
                Main.ButtonSwitchingCommands.PerformClick()
                Main.ButtonSuitesPlus.PerformClick()
            End Sub)
-        EditCell(Switching.DataGridView1, "Column_Parameter", 0, "42")
-        EditCell(Switching.DataGridView1, "Column_Description", 0, "Door")
+        EditCell(Switching.DataGridView1, "Column_Description", 0, "Door", "Right")
+        EditCell(Switching.DataGridView1, "Column_Parameter", 0, "42", "Right")
         Ui(Sub()
                Dim config As SettingNamespace.SettingModule.Struct = Program.Program.Configuration
                config.EE_KF_PZB = 120

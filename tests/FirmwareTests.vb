@@ -15,11 +15,20 @@ Public Class FirmwareTests
         Dim update As Form_FirmwareUpdate = WaitForm(Of Form_FirmwareUpdate)()
         Click(update.Button_Ok)
         WaitUntil(Function() Device.device.BootloaderModus)
+        WaitUntil(Function() update.Button_Ok.Text = Telephone_System_Manager.My.Resources.Resource_Language.Form_FirmwareUpdate_process_enum_openhexfile_Button_Ok_Text)
+        StaysOpen(update)
         Return update
     End Function
 
+    ''' <summary>The dialog is still on the screen for its next step.</summary>
+    Private Shared Sub StaysOpen(ByVal update As Form_FirmwareUpdate)
+        Threading.Thread.Sleep(300)
+        Assert.True(Ui(Function() Not update.IsDisposed AndAlso update.Visible))
+    End Sub
+
     Private Shared Sub ResetAndReconnect(ByVal update As Form_FirmwareUpdate)
         WaitUntil(Function() update.Button_Ok.Text = Telephone_System_Manager.My.Resources.Resource_Language.Form_FirmwareUpdate_process_enum_reset_Button_Ok_Text)
+        StaysOpen(update)
         Click(update.Button_Ok)
         WaitUntil(Function() update.IsDisposed OrElse Not update.Visible)
         WaitUntil(Function() Device.device.Connected = Device.device.State.connected)
@@ -36,6 +45,7 @@ Public Class FirmwareTests
         Click(update.Button_Ok)
         AnswerFileDialog(file)
         WaitUntil(Function() update.Button_Ok.Text = Telephone_System_Manager.My.Resources.Resource_Language.Form_FirmwareUpdate_process_enum_program_verify_Button_Ok_Text)
+        StaysOpen(update)
         Click(update.Button_Ok)
         WaitUntil(Function() update.ProgressBar1.Value = 100, 60)
         ResetAndReconnect(update)

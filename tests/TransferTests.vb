@@ -12,8 +12,15 @@ Public Class TransferTests
         Dim transfer As Form_TransferData = WaitForm(Of Form_TransferData)()
         Assert.True(Ui(Function() transfer.CheckBoxParticipant.Checked AndAlso transfer.CheckBoxSwitchingCommands.Checked))
         Ui(Sub() transfer.CheckBoxSettings.Checked = True)
+        ' The progress bar is read at each packet sent, after the dialog's own step.
+        Dim progress As New List(Of Integer)
+        Dim sent As Packets.isSentEventHandler = Sub() progress.Add(transfer.StatusProgressBar.Value)
+        AddHandler Packets.isSent, sent
         Click(transfer.Button_Ok)
         Assert.Equal(Resource_Language.Form_TransferData_WriteAll_Form_Messagebox, Reply(Nothing))
+        RemoveHandler Packets.isSent, sent
+        WaitUntil(Function() Not transfer.Visible)
+        Assert.True(progress.Count > 1 AndAlso progress.Last() > progress.First())
 
         Ui(Sub()
                Dim participants(-1) As Byte, switching(-1) As Byte, settings(-1) As Byte, count As UShort
@@ -63,7 +70,7 @@ Public Class TransferTests
         Reply("I0014")
         TelephoneAdapter.ChangedOnAdapter.Add(FN.PARTICIPANTS)
 
-        Begin(Sub() Main.ButtonOpen.PerformClick())
+        MouseClick(Main.ButtonOpen, New Drawing.Point(10, 10))
         AnswerFileDialog(file)
         Dim sync As Form_TransferData = WaitForm(Of Form_TransferData)()
         Assert.True(Ui(Function() sync.CheckBoxParticipant.Checked))
