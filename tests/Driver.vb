@@ -131,6 +131,12 @@ Public Module Driver
         Xdotool("click 1")
     End Sub
 
+    ''' <summary>Selects all text of the focused text box and types the new text over it.</summary>
+    Public Sub Retype(ByVal text As String)
+        Xdotool("key ctrl+a")
+        Xdotool("type " & text)
+    End Sub
+
     ''' <summary>
     ''' Clicks a grid's text cell with the mouse, which makes it current and lets the program begin the
     ''' edit (no message may come of the click), selects its text, types the new text and presses the
@@ -142,8 +148,7 @@ Public Module Driver
         Dim editing As Func(Of Boolean) = Function() grid.IsCurrentCellInEditMode AndAlso grid.CurrentCell.RowIndex = row AndAlso grid.CurrentCell.OwningColumn.Name = column
         WaitUntil(Function() editing() OrElse OpenForm(Of Form_Messagebox)() IsNot Nothing)
         Assert.Null(OpenForm(Of Form_Messagebox)())
-        Xdotool("key ctrl+a")
-        Xdotool("type " & text)
+        Retype(text)
         WaitUntil(Function() grid.EditingControl.Text = text)
         Xdotool("key " & key)
         WaitUntil(Function() Not editing() OrElse OpenForm(Of Form_Messagebox)() IsNot Nothing)

@@ -22,8 +22,7 @@ Public Class SettingsTests
         Assert.Equal("1200", Ui(Function() timing.Tb_EE_KF_PZB.Text))
         ' Typed and left with Tab, as a user does: a number beyond Integer's range is out of range too.
         MouseClick(timing.Tb_EE_KF_PZB, New Drawing.Point(70, 10))
-        Xdotool("key ctrl+a")
-        Xdotool("type 99999999999")
+        Retype("99999999999")
         Xdotool("key Tab")
         Reply("E0056")
         Assert.Equal("1200", Ui(Function() timing.Tb_EE_KF_PZB.Text))
