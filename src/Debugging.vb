@@ -39,8 +39,9 @@ Public Function ResultOfAPICall(ByRef functionName As String) As String
 	' A language id of 0 lets Windows choose the message language. The return value is the number
 	' of characters written, or 0 on failure.
 	apiResult = FormatMessage(FORMAT_MESSAGE_FROM_SYSTEM, 0, lastDLLError, 0, errString, 128, 0)
-	' System messages end in CR LF, which is stripped here. For a return of 30, characters 28 and
-	' 29 are removed. A return of 0 leaves the buffer untouched.
+	' Only the characters written are kept. System messages end in CR LF, which is stripped here.
+	' For a return of 30, characters 28 and 29 are removed. A return of 0 leaves an empty text.
+	errString = errString.Substring(0, apiResult)
 	If apiResult > 2 Then
 		errString = errString.Remove(apiResult - 2, 2)
 	End If

@@ -170,8 +170,8 @@ Public Class Form_DirectCall
 
     Private Sub TextBox_DialingNumber_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox_DialingNumber.KeyDown
         Select Case e.KeyCode
-            '48 - 57, DEL = DELETE 
-            Case 48 To 57, Keys.Delete, Keys.Cancel, Keys.Back
+            '48 - 57 and the keypad digits, DEL = DELETE 
+            Case 48 To 57, Keys.NumPad0 To Keys.NumPad9, Keys.Delete, Keys.Cancel, Keys.Back
                 e.SuppressKeyPress = 0
             Case Else
                 e.SuppressKeyPress = 1

@@ -42,7 +42,9 @@ Public Class Form_Einstellungen
 
         ' Opening the program-language page first makes it the selected page, so the form's Tag
         ' already holds a button before any other page button is clicked.
-        Me.Button_UserControl_SoftwareLanguage_1.PerformClick()
+        ' The button is not visible yet during Load, where PerformClick does nothing, so its
+        ' handler is called directly.
+        Button_UserControl_Click(Button_UserControl_SoftwareLanguage_1, EventArgs.Empty)
 
         translate()
         ''temporäres Array mit aktuellen werten anlegen

@@ -115,7 +115,7 @@ Partial Class Form_Language
         Me.Button_Cancel.BackgroundImageMouseDown = My.Resources.Images.button_cancel_down
         Me.Button_Cancel.BackgroundImageMouseHover = My.Resources.Images.button_cancel
         Me.Button_Cancel.BackgroundImageMouseUp = My.Resources.Images.button_cancel
-        Me.Button_Cancel.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Button_Cancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Button_Cancel.Dock = System.Windows.Forms.DockStyle.Right
         Me.Button_Cancel.FlatAppearance.BorderSize = 0
         Me.Button_Cancel.FlatAppearance.CheckedBackColor = System.Drawing.Color.Transparent

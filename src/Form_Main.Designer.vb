@@ -136,7 +136,7 @@ Partial Class Form_Main
         '
         'OpenFileDialogFirmware
         '
-        Me.OpenFileDialogFirmware.DefaultExt = "*.cfg"
+        Me.OpenFileDialogFirmware.DefaultExt = "*.hex"
         Me.OpenFileDialogFirmware.FileName = "*.hex"
         Me.OpenFileDialogFirmware.Filter = "Firmware|*.hex"
         Me.OpenFileDialogFirmware.Title = "Firware Update"

@@ -627,6 +627,7 @@ Partial Public Class Form_Main
     ''' These values must equal the Win32 WM_DEVICECHANGE and DBT_* constants the messages carry.
     ''' </summary>
     Private Const WM_DEVICECHANGE As Integer = &H219
+    Private Const WM_LBUTTONDOWN As Integer = &H201
     Private Const DBT_DEVICEARRIVAL As Integer = &H8000
     Private Const DBT_DEVICEREMOVECOMPLETE As Integer = &H8004
     Private Const DBT_DEVTYP_OEM As Integer = 0
@@ -714,10 +715,10 @@ Partial Public Class Form_Main
                 End Select
         End Select
 
-        ' Mouse messages carry MK_LBUTTON (1) in WParam when only the left button is down. A left
-        ' click while a count box has focus therefore applies the typed count. The test does not
-        ' look at m.Msg, so any message whose WParam low word is 1 triggers it as well.
-        Dim charCode As Keys = m.WParam.ToInt32() And &HFFFF
+        ' A left button press carries MK_LBUTTON (1) in WParam when only that button is down. A left
+        ' click while a count box has focus therefore applies the typed count. Other messages, such
+        ' as a mouse move with the button held or a typed Ctrl+A, leave the typed count alone.
+        Dim charCode As Keys = If(m.Msg = WM_LBUTTONDOWN, m.WParam.ToInt32() And &HFFFF, Keys.None)
         Select Case charCode
             Case Keys.LButton
                 If TextBoxCountParticipants.Focused Then

@@ -63,7 +63,7 @@ Partial Class Form_Project
         Me.Button_ExistingProject.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
         Me.Button_ExistingProject.BackgroundImageMouseDown = My.Resources.Images.button_cancel_down_middle
         Me.Button_ExistingProject.BackgroundImageMouseHover = My.Resources.Images.button_cancel_middle
-        Me.Button_ExistingProject.BackgroundImageMouseUp = My.Resources.Images.button_cancel_down_middle
+        Me.Button_ExistingProject.BackgroundImageMouseUp = My.Resources.Images.button_cancel_middle
         Me.Button_ExistingProject.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Button_ExistingProject.FlatAppearance.BorderSize = 0
         Me.Button_ExistingProject.FlatAppearance.CheckedBackColor = System.Drawing.Color.Transparent

@@ -16,7 +16,7 @@ Public NotInheritable Class Form_Willkommen
 			kick.Play(My.Resources.Images.Telteren_Sound_Logo, AudioPlayMode.Background)
 		End If
 		If My.Application.Info.Title <> "" Then
-			Label_ApplicationTitle.Text = My.Application.Info.AssemblyName
+			Label_ApplicationTitle.Text = My.Application.Info.Title
 		Else
 			Label_ApplicationTitle.Text = System.IO.Path.GetFileNameWithoutExtension(My.Application.Info.AssemblyName)
 		End If

@@ -209,8 +209,11 @@ Public Class UserControl_AssignParticipants
 
                         Else
 
-                            ' A number rejected by Check.check.DialNumber is wiped from the cell.
+                            ' A number rejected by Check.check.DialNumber is wiped from the cell, and
+                            ' from the stored participant, so a test call cannot use the old number.
                             Sender_.Rows(e.RowIndex).Cells("Column_DialNumber").Value = ""
+                            If Change.Change.BytesToStringNumber(Program.Program.Participants(e.RowIndex).EE_TN_RN) <> "" Then Participant.Participant.ProjectChanged = True
+                            Program.Program.Participants(e.RowIndex) = Participant.Participant.GetOne(Sender_.Rows(e.RowIndex))
 
                         End If
 
@@ -432,6 +435,7 @@ Public Class UserControl_AssignParticipants
                         height = Math.Max(height, bounds.Height)
 
                     End If
+                    cellFormat.Dispose()
 
                 Next
 
@@ -447,8 +451,8 @@ Public Class UserControl_AssignParticipants
                 top += height
 
                 ' top already includes this row, so this checks whether one more row of the same
-                ' height still fits. If it does not, the page ends here.
-                If top + height > e.MarginBounds.Bottom Then
+                ' height still fits. If it does not and rows are left, the page ends here.
+                If mRow < .RowCount And top + height > e.MarginBounds.Bottom Then
 
                     e.HasMorePages = True
                     ' Step back one row because the header pass on the next page advances mRow

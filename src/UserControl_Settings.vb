@@ -111,13 +111,16 @@ Public Class UserControl_Settings
         sf.LineAlignment = StringAlignment.Center
         sf.Trimming = StringTrimming.EllipsisCharacter
 
+        Dim cellFont As New Font("Arial", 9, FontStyle, GraphicsUnit.Point, CType(0, Byte))
         Dim r As RectangleF = New RectangleF(xp, yp, 400, 30)
         e.Graphics.DrawRectangle(Pens.Black, r.Left, r.Top, r.Width, r.Height)
-        e.Graphics.DrawString(Feld, New Font("Arial", 9, FontStyle, GraphicsUnit.Point, CType(0, Byte)), Brushes.Black, r, sf)
+        e.Graphics.DrawString(Feld, cellFont, Brushes.Black, r, sf)
 
         Dim r1 As RectangleF = New RectangleF(xp + 400, yp, 100, 30)
         e.Graphics.DrawRectangle(Pens.Black, r1.Left, r1.Top, r1.Width, r1.Height)
-        e.Graphics.DrawString(value, New Font("Arial", 9, FontStyle, GraphicsUnit.Point, CType(0, Byte)), Brushes.Black, r1, sf)
+        e.Graphics.DrawString(value, cellFont, Brushes.Black, r1, sf)
+        cellFont.Dispose()
+        sf.Dispose()
 
         ' The Single height is converted back to the Integer y.
         y = y + r.Height

@@ -127,6 +127,9 @@ Public Class UserControl_SwitchingCommands
         ' Column_Test is read-only, so BeginEdit gives no editor there and only text box editors
         ' arrive here.
         EditingTxtBox = CType(e.Control, TextBox)
+        ' The grid hands the same text box to every edit, so the handlers of an earlier edit go first.
+        RemoveHandler EditingTxtBox.KeyUp, AddressOf DataGridView1_EditingModeKeyUp
+        RemoveHandler EditingTxtBox.KeyDown, AddressOf DataGridView1_EditingModeKeyDown
         AddHandler EditingTxtBox.KeyUp, AddressOf DataGridView1_EditingModeKeyUp
         AddHandler EditingTxtBox.KeyDown, AddressOf DataGridView1_EditingModeKeyDown
     End Sub
@@ -203,8 +206,9 @@ Public Class UserControl_SwitchingCommands
                 mRow += 1
                 newpage = False
                 nextY += height
-                ' This leaves room for one more row of the same height before the bottom margin.
-                If nextY + height > e.MarginBounds.Bottom Then
+                ' This leaves room for one more row of the same height before the bottom margin, when
+                ' rows are left.
+                If mRow < .RowCount And nextY + height > e.MarginBounds.Bottom Then
                     e.HasMorePages = True
                     ' Step back one so the next page's header pass lands on the next unprinted
                     ' row. For example, after row 12 is printed mRow is 13, it drops to 12 here,

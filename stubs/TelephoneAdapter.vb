@@ -3,7 +3,7 @@
 ' ID first), built as src/Telegram reads them. It keeps the files, the PIN and the file versions as the
 ' device would, plays the phones for teach-in and test calls, and has a bootloader mode with its own
 ' program memory for the HIDBootLoader stand-in. It is attached when the program starts; tests attach,
-' detach and set it through its Shared members.
+' detach and set it, a noisy line or a stalled read among it, through its Shared members.
 Imports System.Threading
 Imports Telephone_System_Manager.Telegram
 
@@ -21,6 +21,10 @@ Public NotInheritable Class TelephoneAdapter
     Public Shared Property BootloaderMode As Boolean
     Public Shared Property InSetup As Boolean
     Public Shared Property Pin As UShort = FactoryPin
+    ''' <summary>A noisy line: every data telegram, either way, arrives with its first data byte changed.</summary>
+    Public Shared Property Garbles As Boolean
+    ''' <summary>A read stops after its first data telegram; the adapter stays attached.</summary>
+    Public Shared Property Stalls As Boolean
 
     ''' <summary>The files the adapter holds, by file type.</summary>
     Public Shared ReadOnly Files As New Dictionary(Of String, Byte())
@@ -187,6 +191,7 @@ Public NotInheritable Class TelephoneAdapter
                     Dim start As Integer = receiving.Length
                     Array.Resize(receiving, start + count)
                     Array.Copy(t, 1, receiving, start, count)
+                    If Garbles AndAlso count > 0 Then receiving(start) = CByte((receiving(start) + 1) Mod 256)
                     Answer(Cmd.ACK)
                 End If
             Case Cmd.ENDOFTRANSM
@@ -216,8 +221,10 @@ Public NotInheritable Class TelephoneAdapter
                 ' the last one the end of transmission. An ACK outside a read is not answered.
                 If sending IsNot Nothing Then
                     If sendingOffset < sending.Length Then
+                        If Stalls AndAlso sendingOffset > 0 Then Return
                         Dim chunk(62) As Byte
                         Array.Copy(sending, sendingOffset, chunk, 0, Math.Min(63, sending.Length - sendingOffset))
+                        If Garbles Then chunk(0) = CByte((chunk(0) + 1) Mod 256)
                         sendingOffset += 63
                         Answer(Cmd.RAWDATA, chunk)
                     Else

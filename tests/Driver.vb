@@ -174,6 +174,8 @@ Public Module Driver
         Ui(Sub()
                TelephoneAdapter.SetFileVersionsToProgram()
                TelephoneAdapter.ChangedOnAdapter.Clear()
+               TelephoneAdapter.Garbles = False
+               TelephoneAdapter.Stalls = False
            End Sub)
         If Not TelephoneAdapter.Attached OrElse Not TelephoneAdapter.InSetup OrElse TelephoneAdapter.BootloaderMode OrElse TelephoneAdapter.Pin <> TelephoneAdapter.FactoryPin OrElse Device.device.Connected <> Device.device.State.connected Then
             If TelephoneAdapter.Attached Then

@@ -50,6 +50,14 @@ Public Class MainWindowTests
             Dim config As New Xml.XmlDocument
             config.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
             Assert.Equal("de-DE", config.SelectSingleNode("//appSettings/add[@key='Language']/@value").Value)
+            ' Cancel keeps the language and says so.
+            Begin(Sub() Main.LanguageToolStripMenuItem.PerformClick())
+            Dim language As Form_Language = WaitForm(Of Form_Language)()
+            Click(language.UserControl_Language_pc1.button_sprache_fr)
+            Click(language.Button_Cancel)
+            WaitUntil(Function() Not language.Visible)
+            Assert.Equal(DialogResult.Cancel, Ui(Function() language.DialogResult))
+            Assert.Equal("de-DE", Ui(Function() Program.Program.culture))
         Finally
             ChooseLanguage(Function(f) f.UserControl_Language_pc1.button_sprache_en, "en-GB")
         End Try

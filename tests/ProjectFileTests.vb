@@ -84,6 +84,12 @@ Public Class ProjectFileTests
         Begin(Sub() Main.ButtonNew.PerformClick())
         Reply("I0017", DialogResult.Cancel)
         Assert.Equal(2, Ui(Function() Program.Program.Participants.Length))
+        ' Yes, then Cancel in the save dialog: nothing was saved, so nothing is cleared.
+        Begin(Sub() Main.ButtonNew.PerformClick())
+        Reply("I0017", DialogResult.Yes)
+        AnswerFileDialog(Nothing)
+        Assert.Equal(2, Ui(Function() Program.Program.Participants.Length))
+        Assert.True(Ui(Function() Program.Program.ProjectChanged))
 
         Dim saved As String = NewPath("saved-first.cfg")
         Begin(Sub() Main.ButtonNew.PerformClick())

@@ -13,9 +13,11 @@ Public Class TableTests
         EditCell(grid, "Column_Name", 1, "Kitchen")
         EditCell(grid, "Column_DialNumber", 1, "201", "Tab")
         EditCell(grid, "Column_Name", 2, "Hall", "Up")
+        EditCell(grid, "Column_DialNumber", 2, "305")
         EditCell(grid, "Column_DialNumber", 2, "12a")
         Reply("E0053")
         Assert.Equal("", Ui(Function() CStr(grid.Rows(2).Cells("Column_DialNumber").Value)))
+        Assert.Equal("", Ui(Function() Change.Change.BytesToStringNumber(Program.Program.Participants(2).EE_TN_RN)))
         EditCell(grid, "Column_DialNumber", 0, "0*5", "Tab")
         ' The focus coming into the grid from outside puts the current cell on row 1's dial number.
         Ui(Sub() Main.TextBoxCountParticipants.Focus())
@@ -30,6 +32,14 @@ Public Class TableTests
         Assert.Equal("201", Ui(Function() Change.Change.BytesToStringNumber(Program.Program.Participants(1).EE_TN_RN)))
         Assert.Equal("Kitchen", Ui(Function() Program.Program.Participants(1).EE_TN_NAME))
         Assert.Equal("Hall", Ui(Function() Program.Program.Participants(2).EE_TN_NAME))
+
+        ' A typed count is applied by Return, a click or leaving the box, not by a Ctrl+A in it.
+        MouseClick(Main.TextBoxCountParticipants, New Drawing.Point(5, 5))
+        Retype("1")
+        Xdotool("key ctrl+a")
+        Assert.Equal(3, Ui(Function() Program.Program.Participants.Length))
+        Xdotool("key Return")
+        WaitUntil(Function() Program.Program.Participants.Length = 1)
 
         TypeAndEnter(Main.TextBoxCountParticipants, "201")
         Reply("E0056")

@@ -35,7 +35,7 @@ Public Class TransferTests
     End Sub
 
     <Fact>
-    Public Sub GetData_IntoANewProject_ReadsAllWithoutAsking_AndGivesBackTheTransferredProject()
+    Public Sub GetData_IntoANewProject_ReadsAllWithoutAsking_AndGivesBackTheTransferredProject_ButNotFromAStalledRead()
         Reset()
         FillProject()
         TransferAll()
@@ -54,6 +54,16 @@ Public Class TransferTests
         Assert.Equal("Door", Ui(Function() Program.Program.SwitchingCommands(0).EE_SK_BZ))
         Assert.Equal("42", Ui(Function() Change.Change.BytesToStringNumber(Program.Program.SwitchingCommands(0).EE_SK_KZ)))
         Assert.Equal(120S, Ui(Function() Program.Program.Configuration.EE_KF_PZB))
+
+        ' An adapter that stops sending midway ends the read with one E0026 and a failure.
+        TelephoneAdapter.Stalls = True
+        Begin(Sub() Main.ButtonGet.PerformClick())
+        Dim stalled As Form_TransferData = WaitForm(Of Form_TransferData)()
+        Ui(Sub() stalled.CheckBoxParticipant.Checked = True)
+        Click(stalled.Button_Ok)
+        Reply("E0026", DialogResult.OK, 90)
+        Assert.Equal(Resource_Language.Form_TransferData_catch_msg1, Reply(Nothing))
+        Assert.Equal(2, Ui(Function() Program.Program.Participants.Length))
     End Sub
 
     <Fact>
@@ -144,5 +154,27 @@ Public Class TransferTests
         Assert.Contains("telephone adapter - Version: 1 Subversion: 0", Reply("E0021"))
         Assert.Equal(Resource_Language.Form_TransferData_catch_msg1, Reply(Nothing))
         Assert.False(TelephoneAdapter.Files.ContainsKey(FN.PARTICIPANTS))
+    End Sub
+
+    <Fact>
+    Public Sub TransferAndGetData_OverANoisyLine_FailOnTheChecksum_AndLeaveTheProject()
+        Reset()
+        FillProject()
+        TransferAll()
+        EditCell(Participants.DataGridView1, "Column_Name", 0, "Lobby")
+        TelephoneAdapter.Garbles = True
+        ' The adapter does not acknowledge the end of an upload whose checksum differs.
+        Begin(Sub() Main.ButtonTransfer.PerformClick())
+        Click(WaitForm(Of Form_TransferData)().Button_Ok)
+        Reply("E2100")
+        Assert.Equal(Resource_Language.Form_TransferData_catch_msg1, Reply(Nothing))
+        Assert.False(Ui(Function() Program.Program.ProjectSendToUSB))
+        ' A download whose checksum differs from the adapter's is not taken.
+        Begin(Sub() Main.ButtonGet.PerformClick())
+        Dim getData As Form_TransferData = WaitForm(Of Form_TransferData)()
+        Ui(Sub() getData.CheckBoxParticipant.Checked = True)
+        Click(getData.Button_Ok)
+        Assert.Equal(Resource_Language.Form_TransferData_catch_msg1, Reply(Nothing))
+        Assert.Equal("Lobby", Ui(Function() Program.Program.Participants(0).EE_TN_NAME))
     End Sub
 End Class

@@ -35,15 +35,16 @@ Module Change
     End Function
 
     ''' <summary>
-    ''' Joins the decimal text of every byte, so 00 00 01 02 plus zero padding gives "0...012",
-    ''' which is 12. An empty array or a value over 65535 throws.
+    ''' Joins the decimal text of the PIN digits, which come first: 00 00 01 02 gives "0012", which
+    ''' is 12. The zero padding after the fourth digit is not part of the PIN; a fifth digit that is
+    ''' not 0 is. Fewer than four bytes throw.
     ''' </summary>
     Public Function BytesToPIN(ByVal PIN As Byte()) As UInt16
         Dim Parameter As String = ""
         For Each value As Byte In PIN
             Parameter &= value.ToString
         Next
-        Return CUShort(Parameter)
+        Return CUShort(Parameter.Substring(0, 4) & Parameter.Substring(4).TrimEnd("0"c))
     End Function
 
     ''' <summary>

@@ -256,6 +256,10 @@ Module USB
             Dim hidGuid As Guid
             Hid.HidD_GetHidGuid(hidGuid)
 
+            ' Handles that an earlier find or use opened are closed before they are opened again.
+            For Each handle As SafeFileHandle In {hidHandle, readHandle, writeHandle}
+                If handle IsNot Nothing Then handle.Close()
+            Next
             hidHandle = FileIO.CreateFile(myDevicePathName, 0, FileIO.FILE_SHARE_READ Or FileIO.FILE_SHARE_WRITE, IntPtr.Zero, FileIO.OPEN_EXISTING, 0, 0)
 
             'Get the device's capabilities.
@@ -317,6 +321,10 @@ Module USB
             Dim hidGuid As Guid
             Hid.HidD_GetHidGuid(hidGuid)
 
+            ' Handles that an earlier find or use opened are closed before they are opened again.
+            For Each handle As SafeFileHandle In {hidHandle, readHandle, writeHandle}
+                If handle IsNot Nothing Then handle.Close()
+            Next
             hidHandle = FileIO.CreateFile(myDevicePathName, 0, FileIO.FILE_SHARE_READ Or FileIO.FILE_SHARE_WRITE, IntPtr.Zero, FileIO.OPEN_EXISTING, 0, 0)
 
             'Get the device's capabilities.
@@ -380,6 +388,7 @@ Module USB
         Hid.HidD_GetHidGuid(hidGuid)
         myRegistrationDetected = MyDeviceManagement.RegisterForDeviceNotifications(myDevicePathName, _
             Form_Main.Handle, hidGuid, deviceNotificationHandle)
+        Return myRegistrationDetected
     End Function
 
     ''' <summary>
@@ -469,8 +478,9 @@ Module USB
             End If
 
         Catch ex As Exception
+            ' This runs on a thread-pool thread, where a rethrown exception would end the program;
+            ' the read is over and the waiting telegram routine times out or sees the removal.
             Hid.DisplayException(Form_Main.Name, ex)
-            Throw
         End Try
     End Sub
 End Module

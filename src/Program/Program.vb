@@ -326,8 +326,9 @@ Module Program
     End Property
 
     Public Function ProjectNew() As DialogResult
-        ' Starts as No, so with no unsaved changes the project is reset without asking. Cancel
-        ' changes nothing and is returned so callers can abort.
+        ' Starts as No, so with no unsaved changes the project is reset without asking. Cancel,
+        ' chosen or from a save that did not succeed, changes nothing and is returned so callers
+        ' can abort.
         Dim ret As DialogResult = DialogResult.No
         If ProjectChanged = True Then
             ret = MsgBox(MessageBoxButtons.YesNoCancel, My.Resources.Resource_Language.Program_ProjectNew_ProjectChanged, "I0017")
@@ -337,6 +338,9 @@ Module Program
         Select Case ret
             Case DialogResult.Yes
                 saveResult = ProjektSave()
+                ' A save that was cancelled or failed leaves the project changed; it is kept, and
+                ' Cancel tells the caller to stop.
+                If ProjectChanged Then Return DialogResult.Cancel
 
                 SwitchingCommand.SwitchingCommand.clear()   'daten übergeben
                 SwitchingCommand.SwitchingCommand.RedrawAll(SwitchingCommands)

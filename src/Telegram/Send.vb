@@ -145,7 +145,7 @@ Module Send
             Next
             If hr Or File.Length = 0 Then
                 ' The device receives the byte sum of the whole file to compare with what arrived.
-                ENDOFTRANS(True, Packets.calc_chksum(File))
+                ENDOFTRANS(hr, Packets.calc_chksum(File))
             End If
         End If
     End Sub

@@ -199,6 +199,8 @@ Module WaitFor
         Program.Program.Debug("waitfor_ACK_RD:")
         ' About 50 s of 10 ms polls for the read header.
         Dim xx = 5000
+        ' Every answer below sets hr; no answer in time, or a lost device, leaves the read failed.
+        hr = False
         Do
             If USB.InputBuffer.Length = 64 Then
                 Dim v = 0
@@ -307,7 +309,7 @@ Module WaitFor
             Program.Program.Debug("waitfor_RAWDATA:")
             Dim v As Integer
             ' The 2000-poll limit (about 20 s) restarts for every telegram, not for the whole
-            ' file.
+            ' file, and ends the read when it runs out.
             Dim x = 2000
             v = 0
             Do
@@ -331,6 +333,8 @@ Module WaitFor
                     End Select
                 End If
             Loop While Receive.Timeout(x)
+            ' A device that stays connected but sends nothing more ends the read once the wait ran out.
+            If x = 0 Then Exit While
         End While
 
 
@@ -355,11 +359,13 @@ Module WaitFor
             Program.Program.Debug("waitfor_ENDOFTRANSM:")
             Dim v As Integer = 0
             Dim x = 400
+            ' Only a device checksum equal to the one computed over the received file sets hr True
+            ' again; a differing one, a timeout or a lost device leave it False.
+            hr = False
             Do
                 If USB.InputBuffer.Length > 0 Then
                     Select Case Bytes.Bytes.ToCmd(v, USB.InputBuffer, "cmd")
                         Case Cmd.ENDOFTRANSM
-                            hr = True
                             Program.Program.Debug("Calculated Checksum: " & _chksum)
                             ' The final ACK is sent only when the device's checksum equals the one
                             ' computed over the received file.

@@ -765,7 +765,7 @@ Namespace My.Resources
         '''</summary>
         Friend Shared ReadOnly Property Form_Main_SettingsToolStripMenuItem_Text() As String
             Get
-                Return ResourceManager.GetString("Form_Language_UserControl_Menu_Einstellungen1_Text", resourceCulture)
+                Return ResourceManager.GetString("Form_Main_SettingsToolStripMenuItem_Text", resourceCulture)
             End Get
         End Property
         
