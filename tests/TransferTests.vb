@@ -64,6 +64,8 @@ Public Class TransferTests
         Reply("E0026", DialogResult.OK, 90)
         Assert.Equal(Resource_Language.Form_TransferData_catch_msg1, Reply(Nothing))
         Assert.Equal(2, Ui(Function() Program.Program.Participants.Length))
+        ' The read that the stalled adapter left waiting ends when the adapter is pulled out.
+        Unplug()
     End Sub
 
     <Fact>
