@@ -74,24 +74,24 @@ Module WaitFor
                             Case FN.PARTICIPANTS
                                 ' Each file type must match its expected version and subversion
                                 ' exactly. Any other pair asks for a firmware update.
-                                If 112 = ver And 97 = sver Then
+                                If Participant.Participant.Version = ver And Participant.Participant.SubVersion = sver Then
                                     ok = True
                                 Else
-                                    Program.Program.MsgBox(MessageBoxButtons.OK, ftype.ToUpper & vbNewLine & "PC-Software - Version: " & 112 & " Subversion: " & 97 & vbNewLine & "telephone adapter - Version: " & ver & " Subversion: " & sver & vbNewLine & My.Resources.Resource_Language.waitfor_ACK_GFVERS_firmware_update_needed, "E0021")
+                                    Program.Program.MsgBox(MessageBoxButtons.OK, ftype.ToUpper & vbNewLine & "PC-Software - Version: " & Participant.Participant.Version & " Subversion: " & Participant.Participant.SubVersion & vbNewLine & "telephone adapter - Version: " & ver & " Subversion: " & sver & vbNewLine & My.Resources.Resource_Language.waitfor_ACK_GFVERS_firmware_update_needed, "E0021")
                                     ok = False
                                 End If
                             Case FN.CONFIGURATION
-                                If 99 = ver And 111 = sver Then
+                                If SettingNamespace.SettingModule.Version = ver And SettingNamespace.SettingModule.SubVersion = sver Then
                                     ok = True
                                 Else
-                                    Program.Program.MsgBox(MessageBoxButtons.OK, ftype.ToUpper & vbNewLine & "PC-Software - Version: " & 99 & " Subversion: " & 111 & vbNewLine & "telephone adapter - Version: " & ver & " Subversion: " & sver & vbNewLine & My.Resources.Resource_Language.waitfor_ACK_GFVERS_firmware_update_needed, "E0022")
+                                    Program.Program.MsgBox(MessageBoxButtons.OK, ftype.ToUpper & vbNewLine & "PC-Software - Version: " & SettingNamespace.SettingModule.Version & " Subversion: " & SettingNamespace.SettingModule.SubVersion & vbNewLine & "telephone adapter - Version: " & ver & " Subversion: " & sver & vbNewLine & My.Resources.Resource_Language.waitfor_ACK_GFVERS_firmware_update_needed, "E0022")
                                     ok = False
                                 End If
                             Case FN.SWITCHING_ACT
-                                If 115 = ver And 119 = sver Then
+                                If SwitchingCommand.SwitchingCommand.Version = ver And SwitchingCommand.SwitchingCommand.SubVersion = sver Then
                                     ok = True
                                 Else
-                                    Program.Program.MsgBox(MessageBoxButtons.OK, ftype.ToUpper & vbNewLine & "PC-Software - Version: " & 115 & " Subversion: " & 119 & _
+                                    Program.Program.MsgBox(MessageBoxButtons.OK, ftype.ToUpper & vbNewLine & "PC-Software - Version: " & SwitchingCommand.SwitchingCommand.Version & " Subversion: " & SwitchingCommand.SwitchingCommand.SubVersion & _
                                         vbNewLine & "telephone adapter - Version: " & ver & " Subversion: " & sver & vbNewLine & _
                                          My.Resources.Resource_Language.waitfor_ACK_GFVERS_firmware_update_needed, "E0023")
                                     ok = False
