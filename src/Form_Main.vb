@@ -438,8 +438,7 @@ Partial Public Class Form_Main
     End Sub
 
     Private Sub TextBoxSuites_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxCountParticipants.KeyUp
-        ' 13 is Enter and 9 is Tab.
-        If e.KeyValue = 13 Or e.KeyValue = 9 Then
+        If e.KeyValue = Keys.Enter Or e.KeyValue = Keys.Tab Then
             Me.TextBoxSuites_Action(sender, e)
         End If
     End Sub
@@ -478,7 +477,7 @@ Partial Public Class Form_Main
     End Sub
 
     Private Sub TextBoxCountSwitchingCommands_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxCountSwitchingCommands.KeyUp
-        If e.KeyValue = 13 Or e.KeyValue = 9 Then
+        If e.KeyValue = Keys.Enter Or e.KeyValue = Keys.Tab Then
             Me.TextBoxSwitchingCommands_Action(sender, e)
         End If
     End Sub

@@ -61,7 +61,7 @@ Module check
             End If
         End If
         If Result = False Then
-            Program.Program.MsgBox(0, msg & " " & vbCrLf & My.Resources.Resource_Language.Check_Range_Invalid1 & " " & min & " " & My.Resources.Resource_Language.Check_Range_Invalid2 & " " & max & " ", "E0056")
+            Program.Program.MsgBox(MessageBoxButtons.OK, msg & " " & vbCrLf & My.Resources.Resource_Language.Check_Range_Invalid1 & " " & min & " " & My.Resources.Resource_Language.Check_Range_Invalid2 & " " & max & " ", "E0056")
         End If
         Return Result
     End Function
