@@ -69,8 +69,6 @@ Public Class UserControl_AssignParticipants
     End Sub
 
     Private Sub DataGridView1_CurrentCellChanged(sender As Object, e As EventArgs) Handles DataGridView1.CurrentCellChanged
-        Dim x As DataGridView = New DataGridView
-        x = DataGridView1
         If DataGridView1.SelectedCells.Count > 0 Then
             ' Starting an edit on every cell change lets typing go straight into the cell. False
             ' leaves the existing text unselected.
@@ -80,7 +78,7 @@ Public Class UserControl_AssignParticipants
 
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
 
-        Dim Sender_ As New DataGridView : Sender_ = DirectCast(sender, DataGridView)
+        Dim Sender_ As DataGridView = DirectCast(sender, DataGridView)
 
         ' Header clicks have RowIndex -1. Every branch below indexes Program.Participants with the
         ' grid row index, so grid rows and that list must keep the same order.
@@ -183,7 +181,7 @@ Public Class UserControl_AssignParticipants
 
     Private Sub DataGridView1_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
 
-        Dim Sender_ As New DataGridView : Sender_ = DirectCast(sender, DataGridView)
+        Dim Sender_ As DataGridView = DirectCast(sender, DataGridView)
 
         Select Case e.RowIndex
 
@@ -239,7 +237,7 @@ Public Class UserControl_AssignParticipants
 
     Private Sub DataGridView1_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
 
-        Dim Sender_ As New DataGridView : Sender_ = DirectCast(sender, DataGridView)
+        Dim Sender_ As DataGridView = DirectCast(sender, DataGridView)
 
         Select Case e.RowIndex
 

@@ -52,8 +52,7 @@ Public Class UserControl_SwitchingCommands
     End Sub
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        Dim DataGridView1 As DataGridView = New DataGridView
-        DataGridView1 = CType(sender, DataGridView)
+        Dim DataGridView1 As DataGridView = CType(sender, DataGridView)
         Dim index As Integer = e.RowIndex
         If index > -1 Then
             '//Current Column
@@ -77,8 +76,7 @@ Public Class UserControl_SwitchingCommands
     End Sub
 
     Private Sub DataGridView1_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
-        Dim DataGridView1 As DataGridView = New DataGridView
-        DataGridView1 = CType(sender, DataGridView)
+        Dim DataGridView1 As DataGridView = CType(sender, DataGridView)
         Dim index As Integer = e.RowIndex
         If index > -1 Then
             '//Current Column
@@ -185,7 +183,7 @@ Public Class UserControl_SwitchingCommands
                 Dim height As Single = 0.0F
                 For Each c As DataGridViewCell In r.Cells
                     ' The Test button column is not printed.
-                    If CType(d.Columns(c.ColumnIndex), DataGridViewColumn).Name <> "Column_Test" Then
+                    If d.Columns(c.ColumnIndex).Name <> "Column_Test" Then
                         ' MinimumWidth is used instead of Width, so the printout keeps the
                         ' designer widths whatever ColumnResize has set.
                         Dim rCell As RectangleF = New RectangleF(nextX, nextY, .Columns(c.ColumnIndex).MinimumWidth, c.Size.Height)

@@ -48,7 +48,7 @@ Module Bytes
     ''' </summary>
     Function ToULong(ByRef NextIndex As Integer, ByVal Bytes() As Byte, Optional debugText As String = "") As UInteger
         ' Reads 4 bytes and advances NextIndex by 4.
-        Dim Wert As UInteger = BitConverter.ToUInt32(Bytes, NextIndex).ToString
+        Dim Wert As UInteger = BitConverter.ToUInt32(Bytes, NextIndex)
         NextIndex += BitConverter.GetBytes(Wert).Length
         Program.Program.Debug(debugText & " ToULong=" & Wert)
         Return Wert
@@ -59,7 +59,7 @@ Module Bytes
     '''</summary>
     Function ToUDouble(ByRef NextIndex As Integer, ByVal Bytes() As Byte, Optional debugText As String = "") As UInteger
         ' Reads the same 4-byte unsigned value as ToULong.
-        Dim Wert As UInteger = BitConverter.ToUInt32(Bytes, NextIndex).ToString
+        Dim Wert As UInteger = BitConverter.ToUInt32(Bytes, NextIndex)
         NextIndex += BitConverter.GetBytes(Wert).Length
         Program.Program.Debug(debugText & " ToUDouble=" & Wert)
         Return Wert

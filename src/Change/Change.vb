@@ -162,8 +162,7 @@ Module Change
     ''' Wandle Byte() { &HAA, &HBB, &HCC, ...} in "AA-BB-CC..." 
     '''</summary>
     Public Function BytesToHexString(ByVal b As Byte()) As String
-        Dim s As String = BitConverter.ToString(b)
-        Return s
+        Return BitConverter.ToString(b)
     End Function
 
 End Module

@@ -140,11 +140,9 @@ Module Program
 
         ' The Tag of these buttons must hold the matching user controls. Any other type makes
         ' CType throw, and Nothing fails on the call.
-        Dim tmp As UserControl_AssignParticipants = CType(Form_Main.ButtonAssignParticipants.Tag, UserControl_AssignParticipants)
-        tmp.ButtonEnable(state)
+        CType(Form_Main.ButtonAssignParticipants.Tag, UserControl_AssignParticipants).ButtonEnable(state)
 
-        Dim tmp1 As UserControl_SwitchingCommands = CType(Form_Main.ButtonSwitchingCommands.Tag, UserControl_SwitchingCommands)
-        tmp1.ButtonEnable(state)
+        CType(Form_Main.ButtonSwitchingCommands.Tag, UserControl_SwitchingCommands).ButtonEnable(state)
 
     End Sub
 
