@@ -48,21 +48,21 @@ Public Class Form_DirectCall
     End Sub
 
     Public Function TestPhone() As process_enum
-        Dim re2 As Boolean = True
-        Dim re3 As Telegram.FN.HookState
+        Dim hr As Boolean = True
+        Dim hook_state As Telegram.FN.HookState
         Dim Vorwahl() As Byte = Change.StringNumberToBytes(TextBox_DialingNumber.Text)
 
         ' If the number fails the check, no Return runs and the function yields the default value,
         ' testphone. The click handler then shows the first step again and keeps the dialog open.
         If check.DialNumber(TextBox_DialingNumber.Text) Then
             Waiting()
-            re3 = Telegram.FN.HookState.onhook
-            Call Telegram.Send.TESTPHONE(re2, re3, Change.StringNumberToBytes(TextBox_DialingNumber.Text), Len(TextBox_DialingNumber.Text), Telegram.FN.HookState.onhook)
-            ' Comparison binds tighter than And, so this reads re2 And (re3 = offhook). A handset
+            hook_state = Telegram.FN.HookState.onhook
+            Call Telegram.Send.TESTPHONE(hr, hook_state, Change.StringNumberToBytes(TextBox_DialingNumber.Text), Len(TextBox_DialingNumber.Text), Telegram.FN.HookState.onhook)
+            ' Comparison binds tighter than And, so this reads hr And (hook_state = offhook). A handset
             ' already lifted skips the release step.
-            If re2 And re3 = Telegram.FN.HookState.offhook Then
+            If hr And hook_state = Telegram.FN.HookState.offhook Then
                 Return process_enum.quit
-            ElseIf re2 And re3 = Telegram.FN.HookState.onhook Then
+            ElseIf hr And hook_state = Telegram.FN.HookState.onhook Then
                 Return process_enum.testphonerelease
             Else
                 Return process_enum.error
@@ -71,16 +71,16 @@ Public Class Form_DirectCall
         End If
     End Function
     Public Function TestPhoneRelease() As process_enum
-        Dim re2 As Boolean = True
-        Dim re3 As Telegram.FN.HookState
+        Dim hr As Boolean = True
+        Dim hook_state As Telegram.FN.HookState
 
         ' Same as TestPhone: a rejected number yields testphone, which sends the dialog back to
         ' the dial step.
         If check.DialNumber(TextBox_DialingNumber.Text) Then
             Waiting()
-            re3 = Telegram.FN.HookState.offhook
-            Call Telegram.Send.TESTPHONE(re2, re3, Change.StringNumberToBytes(TextBox_DialingNumber.Text), Len(TextBox_DialingNumber.Text), Telegram.FN.HookState.offhook)
-            If re2 And re3 = Telegram.FN.HookState.offhook Then
+            hook_state = Telegram.FN.HookState.offhook
+            Call Telegram.Send.TESTPHONE(hr, hook_state, Change.StringNumberToBytes(TextBox_DialingNumber.Text), Len(TextBox_DialingNumber.Text), Telegram.FN.HookState.offhook)
+            If hr And hook_state = Telegram.FN.HookState.offhook Then
                 Return process_enum.quit
             Else
                 Return process_enum.error

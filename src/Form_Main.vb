@@ -232,7 +232,7 @@ Partial Public Class Form_Main
             Program.culture = ConfigurationManager.AppSettings("Language")
         End If
 
-        Program.reality = Me
+        Program.MainForm = Me
 
         Activate()
         ' Selecting the participants page here sets PanelContent.Tag before any plus or minus

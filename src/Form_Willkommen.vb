@@ -12,8 +12,8 @@ Public NotInheritable Class Form_Willkommen
 	''' </summary>
 	Private Sub Form_Willkommen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 		If My.Forms.m_Form_Main Is Nothing Then
-			Dim kick = New Microsoft.VisualBasic.Devices.Audio
-			kick.Play(My.Resources.Images.Telteren_Sound_Logo, AudioPlayMode.Background)
+			Dim audio = New Microsoft.VisualBasic.Devices.Audio
+			audio.Play(My.Resources.Images.Telteren_Sound_Logo, AudioPlayMode.Background)
 		End If
 		If My.Application.Info.Title <> "" Then
 			Label_ApplicationTitle.Text = My.Application.Info.Title

@@ -193,12 +193,12 @@ Public Class UserControl_AssignParticipants
 
                         If Check.check.DialNumber(Sender_.Rows(e.RowIndex).Cells("Column_DialNumber").Value) Then
 
-                            Dim aOne As Participant.Participant.Struct = Program.Program.Participants(e.RowIndex)
-                            Dim aTwo As Participant.Participant.Struct = Participant.Participant.GetOne(Sender_.Rows(e.RowIndex))
+                            Dim OldStruct As Participant.Participant.Struct = Program.Program.Participants(e.RowIndex)
+                            Dim NewStruct As Participant.Participant.Struct = Participant.Participant.GetOne(Sender_.Rows(e.RowIndex))
 
                             ' Only a changed number marks the project changed, so leaving the cell
                             ' without editing leaves the flag alone.
-                            If Change.Change.BytesToStringNumber(aOne.EE_TN_RN) <> Change.Change.BytesToStringNumber(aTwo.EE_TN_RN) Then
+                            If Change.Change.BytesToStringNumber(OldStruct.EE_TN_RN) <> Change.Change.BytesToStringNumber(NewStruct.EE_TN_RN) Then
 
                                 Participant.Participant.ProjectChanged = True
                                 Program.Program.Participants(e.RowIndex) = Participant.Participant.GetOne(Sender_.Rows(e.RowIndex))
@@ -217,12 +217,12 @@ Public Class UserControl_AssignParticipants
 
                     Case "Column_Name", "Column_Active", "Column_SwitchingCommand"
 
-                        Dim aOne As Participant.Participant.Struct = Program.Program.Participants(e.RowIndex)
-                        Dim aTwo As Participant.Participant.Struct = Participant.Participant.GetOne(Sender_.Rows(e.RowIndex))
+                        Dim OldStruct As Participant.Participant.Struct = Program.Program.Participants(e.RowIndex)
+                        Dim NewStruct As Participant.Participant.Struct = Participant.Participant.GetOne(Sender_.Rows(e.RowIndex))
 
                         ' A change in the name or in either flag is enough to store the row and
                         ' mark the project changed.
-                        If aOne.EE_TN_NAME <> aTwo.EE_TN_NAME Or aOne.EE_TN_SK_AKT <> aTwo.EE_TN_SK_AKT Or aOne.EE_TN_TB_AKT <> aTwo.EE_TN_TB_AKT Then
+                        If OldStruct.EE_TN_NAME <> NewStruct.EE_TN_NAME Or OldStruct.EE_TN_SK_AKT <> NewStruct.EE_TN_SK_AKT Or OldStruct.EE_TN_TB_AKT <> NewStruct.EE_TN_TB_AKT Then
 
                             Participant.Participant.ProjectChanged = True
                             Program.Program.Participants(e.RowIndex) = Participant.Participant.GetOne(Sender_.Rows(e.RowIndex))

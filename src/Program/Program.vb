@@ -13,7 +13,7 @@ Namespace Program
 ''' exist before they run.
 ''' </summary>
 Module Program
-    Public reality As Form_Main
+    Public MainForm As Form_Main
     Public UE As System.Text.UnicodeEncoding
     Public AE As System.Text.ASCIIEncoding
     Public _Settings As SettingNamespace.SettingModule.Struct

@@ -3,16 +3,16 @@ Namespace Telegram
 
 Module WaitFor
 
-    Private _CanelCall As Boolean
+    Private _CancelCall As Boolean
     ''' <summary>
     ''' Abbrechen des Einlesens der Twinbus-ids (durch User)
     ''' </summary>
     Public Property CancelCall() As Boolean
         Get
-            Return _CanelCall
+            Return _CancelCall
         End Get
         Set(value As Boolean)
-            _CanelCall = value
+            _CancelCall = value
         End Set
     End Property
 
