@@ -4,8 +4,6 @@ Imports Telephone_System_Manager.Change
 Imports Telephone_System_Manager.Device
 Imports Telephone_System_Manager.SwitchingCommand
 Imports Telephone_System_Manager.Program
-Imports Telephone_System_Manager.Language
-Imports Telephone_System_Manager.Settings
 Imports Telephone_System_Manager.HID
 
 
