@@ -4,7 +4,7 @@ Public Class UserControl_Settings_1
     ''' Gates the combo box handler. It stays False while liste_füllen loads values, so filling the
     ''' controls neither saves nor marks the project changed.
     ''' </summary>
-    Dim t As Boolean = False
+    Dim saveOnChange As Boolean = False
     Public Sub save()
         Dim config As Telephone_System_Manager.SettingNamespace.SettingModule.Struct = Program.Configuration
         ' Both lists are DropDownList, so Text is one listed digit: 0 to 9 here, 1 to 9 for SZS.
@@ -24,9 +24,9 @@ Public Class UserControl_Settings_1
         SettingNamespace.SettingModule.ProjectChanged = True
     End Sub
     Public Sub liste_füllen()
-        ' Setting Text below raises SelectedValueChanged, and with t False that handler skips
-        ' saving.
-        t = False
+        ' Setting Text below raises SelectedValueChanged, and with saveOnChange False that handler
+        ' skips saving.
+        saveOnChange = False
         Cb_EE_KF_EVS.Text = Program.Configuration.EE_KF_EVS
         Cb_EE_KF_SZS.Text = Program.Configuration.EE_KF_SZS
 
@@ -40,7 +40,7 @@ Public Class UserControl_Settings_1
         Else
             Rb_EE_KF_SKA_off.Checked = True
         End If
-        t = True
+        saveOnChange = True
     End Sub
     Public Sub translate()
         Rb_EE_KF_SAK_off.Text = My.Resources.Resource_Language.UserControl_Settings_1_Rb_EE_KF_SAK_off_Text
@@ -58,7 +58,7 @@ Public Class UserControl_Settings_1
     End Sub
 
     ''' <summary>
-    ''' Not gated by t, because setting Checked from code raises no Click.
+    ''' Not gated by saveOnChange, because setting Checked from code raises no Click.
     ''' </summary>
     Private Sub Collector_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rb_EE_KF_SAK_on.Click, Rb_EE_KF_SAK_off.Click, Rb_EE_KF_SKA_off.Click, Rb_EE_KF_SKA_on.Click
         Program.ProjectChanged = True
@@ -72,7 +72,7 @@ Public Class UserControl_Settings_1
         save()
     End Sub
     Private Sub Collector_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cb_EE_KF_EVS.SelectedValueChanged, Cb_EE_KF_SZS.SelectedValueChanged
-        If t Then
+        If saveOnChange Then
             Program.ProjectChanged = True
             save()
         End If

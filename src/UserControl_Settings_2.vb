@@ -2,7 +2,7 @@ Imports Telephone_System_Manager.SettingNamespace.SettingModule
 Imports Telephone_System_Manager.Program.Program
 
 Public Class UserControl_Settings_2
-    Dim t As Boolean = False
+    Dim saveOnChange As Boolean = False
 
     Public Sub save()
         Dim Control As Struct
@@ -35,7 +35,7 @@ Public Class UserControl_Settings_2
         ' Keep the flag false while the controls are filled, so setting the combo text below does
         ' not raise a save. The radio buttons are saved only from Click and KeyUp, which setting
         ' Checked in code does not raise.
-        t = False
+        saveOnChange = False
         If Configuration.EE_KF_TOF Then
             Rb_EE_KF_TOF_on.Checked = True
         Else
@@ -54,7 +54,7 @@ Public Class UserControl_Settings_2
         Else
             Rb_EE_KF_TOA_NEW_off.Checked = True
         End If
-        t = True
+        saveOnChange = True
     End Sub
     Public Sub translate()
         Rb_EE_KF_TOF_off.Text = My.Resources.Resource_Language.UserControl_Settings_2_Rb_EE_KF_TOF_off_Text
@@ -94,6 +94,6 @@ Public Class UserControl_Settings_2
     End Sub
 
     Private Sub Collector_SelectedValueChanged(sender As Object, e As EventArgs) Handles Cb_EE_KF_KZT.SelectedValueChanged
-        If t = True Then save()
+        If saveOnChange = True Then save()
     End Sub
 End Class

@@ -4,7 +4,7 @@ Public Class UserControl_Settings_5
     ''' Gate for Collector_SelectedValueChanged. It stays False while liste_füllen writes the
     ''' configuration into the controls, so the dropdowns do not save a half-loaded state.
     ''' </summary>
-    Dim t As Boolean = False 'Sub Collector_SelectedValueChanged ausführen?
+    Dim saveOnChange As Boolean = False 'Sub Collector_SelectedValueChanged ausführen?
 
     'Settings speichern
     Public Sub save()
@@ -32,7 +32,7 @@ Public Class UserControl_Settings_5
     'Liste füllen
     Public Sub liste_füllen()
         ' Must come before the dropdown text is set, which raises SelectedValueChanged.
-        t = False
+        saveOnChange = False
         With Configuration
             Cb_EE_KF_VOD.Text = Configuration.EE_KF_VOD
             Cb_EE_KF_VOT.Text = Configuration.EE_KF_VOT
@@ -45,7 +45,7 @@ Public Class UserControl_Settings_5
 
         End With
         ' Only re-enable saving after every control holds the loaded value.
-        t = True
+        saveOnChange = True
     End Sub
     'Translate
     Public Sub translate()
@@ -116,7 +116,7 @@ Public Class UserControl_Settings_5
 
     Private Sub Collector_SelectedValueChanged(sender As Object, e As System.EventArgs) Handles Cb_EE_KF_VOT.SelectedValueChanged, Cb_EE_KF_VOD.SelectedValueChanged
 
-        If t = True Then
+        If saveOnChange = True Then
             save()
         End If
     End Sub
