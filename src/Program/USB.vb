@@ -256,10 +256,7 @@ Module USB
             Dim hidGuid As Guid
             Hid.HidD_GetHidGuid(hidGuid)
 
-            ' Handles that an earlier find or use opened are closed before they are opened again.
-            For Each handle As SafeFileHandle In {hidHandle, readHandle, writeHandle}
-                If handle IsNot Nothing Then handle.Close()
-            Next
+            CloseHandles()
             hidHandle = FileIO.CreateFile(myDevicePathName, 0, FileIO.FILE_SHARE_READ Or FileIO.FILE_SHARE_WRITE, IntPtr.Zero, FileIO.OPEN_EXISTING, 0, 0)
 
             'Get the device's capabilities.
@@ -321,10 +318,7 @@ Module USB
             Dim hidGuid As Guid
             Hid.HidD_GetHidGuid(hidGuid)
 
-            ' Handles that an earlier find or use opened are closed before they are opened again.
-            For Each handle As SafeFileHandle In {hidHandle, readHandle, writeHandle}
-                If handle IsNot Nothing Then handle.Close()
-            Next
+            CloseHandles()
             hidHandle = FileIO.CreateFile(myDevicePathName, 0, FileIO.FILE_SHARE_READ Or FileIO.FILE_SHARE_WRITE, IntPtr.Zero, FileIO.OPEN_EXISTING, 0, 0)
 
             'Get the device's capabilities.
@@ -374,6 +368,16 @@ Module USB
             Throw
         End Try
     End Function
+
+    ''' <summary>
+    ''' Closes the handles that an earlier find or use opened, before UseTheHid or UnUseTheHid opens
+    ''' them again.
+    ''' </summary>
+    Sub CloseHandles()
+        For Each handle As SafeFileHandle In {hidHandle, readHandle, writeHandle}
+            If handle IsNot Nothing Then handle.Close()
+        Next
+    End Sub
 
     ''' <summary>
     ''' Depends on myDevicePathName having been set by FindTheHid, UseTheHid or UnUseTheHid
